@@ -755,14 +755,18 @@ Partial Public Class FormMain
         FormShadowFlag = My.Settings("FormShadow")
 
         ' Excel is detected by whether its ProgID is registered. This code only sets the flag to
-        ' True and never clears it.
-        If Type.GetTypeFromProgID("Excel.Application") IsNot Nothing Then
+        ' True and never clears it. Mono has no COM registry and throws here, so Excel counts as
+        ' not installed there.
+        Try
+            If Type.GetTypeFromProgID("Excel.Application") IsNot Nothing Then
 
-            ' エクセルフラグ
-            '
-            ExcelInstallFlag = True
+                ' エクセルフラグ
+                '
+                ExcelInstallFlag = True
 
-        End If
+            End If
+        Catch ex As NotImplementedException
+        End Try
 
         ' When the shadow is off the width is 0, so later sizing adds no shadow margin.
         If FormShadowFlag Then

@@ -49,8 +49,8 @@ Partial Public Class FormMain
             PictureBoxButtonBackground.BackColor = System.Drawing.Color.FromArgb(ColorAlpha, ColorRed, ColorGreen, ColorBlue)
         End If
 
-        'フォーム設定
-        FormMainLoad(ThisMethodName)
+        'フォーム設定 (Mono raises this for the first tab added in FormMain_Load, before the buttons exist)
+        If FormMainReadyFLag Then FormMainLoad(ThisMethodName)
     End Sub
 
     Private Sub CheckBoxTopMost_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxTopMost.CheckedChanged

@@ -1075,6 +1075,7 @@ Partial Class FormMain
         Me.MaximumSize = New System.Drawing.Size(FormWidthMax, FormHeightMax)
         Me.MinimumSize = New System.Drawing.Size(FormWidthMin, FormHeightMin)
         Me.Name = "FormMain"
+        Me.ShowInTaskbar = False
         Me.Text = "AsToyBox  Ver x.xx"
         CType(Me.PictureBoxSizeChange, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBoxButtonBackground, System.ComponentModel.ISupportInitialize).EndInit()
