@@ -584,8 +584,9 @@ Partial Public Class FormMain
         '
         If Not ShowMode And Not My.Settings.Item("ReStart") Then
 
-            ' The form stays visible only in ShowMode or when the ReStart setting is True.
-            Me.Hide()
+            ' The form stays visible only in ShowMode or when the ReStart setting is True. A Hide
+            ' inside Load is undone by the Show that raised Load, so it is posted to run after it.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
 
         End If
 

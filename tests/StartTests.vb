@@ -1,0 +1,32 @@
+Public Class StartTests
+    Inherits TestEnvironment
+
+    <Fact>
+    Public Sub StartBuildsTabsAndButtonsFromSettings()
+        With AsToyBox.My.Settings
+            .TabPageText1 = "Tools"
+            .TabPageText3 = "Mail"
+            .ButtonPath100 = Folder
+            .ButtonFile100 = "tool.sh"
+            .ButtonText100 = "Tool"
+            .ButtonPath101 = Folder
+            .ButtonFile101 = "note.txt"
+        End With
+        Using New DialogAnswer()
+            Dim Form = StartFormMain()
+
+            Assert.Equal({"Tools", "Mail"}, Form.TabControl.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
+            Assert.True(Form.NotifyIcon1.Visible)
+            Assert.Equal("Tool", Form.Button00.Text)
+            Assert.True(Form.Button00.Enabled)
+            Assert.Equal("note.txt", Form.Button01.Text)
+            Assert.Equal("102", Form.Button02.Text)
+            Assert.False(Form.Button02.Enabled)
+            Assert.Equal(Color.LightGray, Form.Button02.BackColor)
+            Assert.Equal("tool.sh" & vbCrLf, Form.ToolTip.GetToolTip(Form.Button00))
+            ' Started without /Show and not after a ReStart, it hides to the tray.
+            Application.DoEvents()
+            Assert.False(Form.Visible)
+        End Using
+    End Sub
+End Class

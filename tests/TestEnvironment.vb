@@ -1,0 +1,36 @@
+''' <summary>
+''' Puts My.Settings back to its defaults before each test and closes the forms the test opened,
+''' so every test starts the program's forms afresh.
+''' </summary>
+Public MustInherit Class TestEnvironment
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "AsToyBoxTest" & Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        For Each Value As Configuration.SettingsPropertyValue In AsToyBox.My.MySettings.Default.PropertyValues
+            Value.PropertyValue = Value.Property.DefaultValue
+        Next
+        ' Run-time state the modules keep between starts of the form.
+        ModuleInitialize.ShowMode = False
+        ModuleInitialize.FormSettingShowFlag = False
+        ModuleInitialize.ButtonGuideFlag = False
+        AsToyBox.My.Settings.ButtonImagePath = Folder
+    End Sub
+
+    ''' <summary>The main form as the program makes it: My.Forms' default instance, shown.</summary>
+    Protected Function StartFormMain() As FormMain
+        Dim Form = AsToyBox.My.MyProject.Forms.FormMain
+        Form.Show()
+        Return Form
+    End Function
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Open.Dispose()
+        Next
+        AsToyBox.My.MyProject.Forms.FormMain = Nothing
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
