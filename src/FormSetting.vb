@@ -48,6 +48,8 @@ Public Class FormSetting
     End Sub
 
     Private Sub ButtonGuide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonGuide.Click
+        ' Filled here too, as FormSetting may have been opened by /FormSetting=Show.
+        FormGuide.TextBoxGuide.Text = FormGuideMessage
         FormGuide.Show()
     End Sub
 

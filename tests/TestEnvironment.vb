@@ -10,7 +10,8 @@ Public MustInherit Class TestEnvironment
     Protected Sub New()
         Directory.CreateDirectory(Folder)
         For Each Value As Configuration.SettingsPropertyValue In AsToyBox.My.MySettings.Default.PropertyValues
-            Value.PropertyValue = Value.Property.DefaultValue
+            Value.SerializedValue = Value.Property.DefaultValue
+            Value.Deserialized = False
         Next
         ' Run-time state the modules keep between starts of the form.
         ModuleInitialize.ShowMode = False
