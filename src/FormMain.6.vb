@@ -259,6 +259,8 @@ Partial Public Class FormMain
                     End If
 
                     '======================================================================================================================
+                    ' ProcessName and the found flags below are the clicked button's own.
+                    ProcessCheck(MethodName, Bank, Bangou)
                     If System.Diagnostics.Process.GetProcessesByName(ProcessName).Length > 0 Then
                         Call LogOut(MethodName, MethodName & "  Line 2022 , " & FuncCurrentLineNumberGet(2025) & vbCrLf)
                         Dim MainProcess As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName(ProcessName)

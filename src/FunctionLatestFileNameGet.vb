@@ -80,13 +80,12 @@ Module FunctionLatestFileNameGet
         Dim Drive As String
         Dim FileCount As Integer
 
-        ' Only the first character is taken as the drive letter. A UNC path gives "\:\", which
-        ' Directory.Exists reports as missing, so no search runs.
-        Drive = Left(PathNameDir, 1)
+        ' The root of the folder is checked: "C:\", a UNC share, or "/" off Windows.
+        Drive = Path.GetPathRoot(PathNameDir)
         '初期化
         FileCount = 0
 
-        If Directory.Exists(Drive & ":\") Then
+        If Directory.Exists(Drive) Then
 
             Dim Di As IO.DirectoryInfo = New IO.DirectoryInfo(PathNameDir)
 
@@ -105,7 +104,7 @@ Module FunctionLatestFileNameGet
                 For Each FindFile As IO.FileInfo In FindFileNames
                     FileCount += 1
                     LogOut(FunctionName, FileCount.ToString & "  " & FindFile.FullName)
-                    FormMain.ListBoxSort.Items.Add(FindFile.FullName)
+                    FormMain.ListBoxSort.Items.Add(PathNameDir & "\" & FindFile.Name)
                 Next
                 LogOut(FunctionName, "")
                 LogOut(FunctionName, FileNumber.ToString)

@@ -63,10 +63,9 @@ Module FunctionTodayFileNameGet
         LogOut(ThisMedhodName, "   SearchPattern = " & SearchPattern)
         LogOut(ThisMedhodName, "")
 
-        ' Only the drive root, such as "C:\", is checked. A missing folder on an existing drive is
-        ' left to the Try. A path not starting with a drive letter skips the search and ends in
-        ' the not-found dialog.
-        If System.IO.Directory.Exists(Left(PathNameDir & "", 1) & ":\") Then
+        ' Only the root, such as "C:\" (or "/" off Windows), is checked. A missing folder on an
+        ' existing drive is left to the Try.
+        If System.IO.Directory.Exists(Path.GetPathRoot(PathNameDir)) Then
             Try
                 Dim TFNGDir As New DirectoryInfo(PathNameDir)
                 QueryFiles = TFNGDir.EnumerateFiles(SearchPattern & ExtentionNameDir, SearchOption.TopDirectoryOnly)        ' Enumerable コレクション　時間がかかった時も表示可能？
@@ -85,7 +84,7 @@ Module FunctionTodayFileNameGet
                         ' FullName includes the folder, so a date in the folder path also matches.
                         ' When several files match, the last one enumerated wins.
                         If InStr(File.FullName, MatchDate) Then
-                            MatchFileName = File.FullName
+                            MatchFileName = PathNameDir & "\" & File.Name
                         End If
                     Next
                 Catch exception As Exception
