@@ -18,6 +18,7 @@ trap 'rm -rf "$home"' EXIT
 cd "$tests"
 set +e
 HOME="$home" UserProfile="$home" MONO_IOMAP=all FONTCONFIG_FILE="$OLDPWD/fonts.conf" \
+    LD_LIBRARY_PATH="$OLDPWD/src/bin/Release/net48" \
     timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" \
     mono "$(dirname "$runner")/.\\xunit.console.exe" AsToyBox.Tests.dll -noshadow -parallel none | tee "$home/out"
 status=${PIPESTATUS[0]}

@@ -1,0 +1,49 @@
+Public Class LaunchTests
+    Inherits TestEnvironment
+
+    <Fact>
+    Public Sub ClickStartsTheButtonsProgramAndAMissingFileIsReported()
+        File.WriteAllText(Path.Combine(Folder, "tool.sh"), "#!/bin/sh" & vbLf & "echo ""$*"" > """ & Folder & "/out.txt""" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(Folder, "tool.sh") & """").WaitForExit()
+        With AsToyBox.My.Settings
+            .ButtonPath100 = Folder
+            .ButtonFile100 = "tool.sh"
+            .ButtonParameter100 = "hello"
+            .ButtonPath101 = Folder
+            .ButtonFile101 = "missing.sh"
+        End With
+        Using Answer As New DialogAnswer()
+            Dim Form = StartFormMain()
+            Form.Button00.PerformClick()
+            Dim Output = Path.Combine(Folder, "out.txt")
+            Dim Waited = Stopwatch.StartNew()
+            Do Until File.Exists(Output) AndAlso File.ReadAllText(Output) <> "" OrElse Waited.ElapsedMilliseconds > 10000
+                Threading.Thread.Sleep(100)
+            Loop
+            Assert.Equal("hello" & vbLf, File.ReadAllText(Output))
+
+            Form.Button01.PerformClick()
+            Assert.Contains(Answer.Messages, Function(m) m.StartsWith("指定されたファイルが見つかりません。") AndAlso m.Contains("missing.sh"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnExcelBookIsStartedThroughABatchFileInItsOwnProcess()
+        File.WriteAllText(Path.Combine(Folder, "book.xlsx"), "")
+        AsToyBox.My.Settings.ButtonPath100 = Folder
+        AsToyBox.My.Settings.ButtonFile100 = "book.xlsx"
+        Using New DialogAnswer()
+            Dim Form = StartFormMain()
+            Dim Batch = ExecutePathName & "\" & ExecuteBaseName & ".ExcelBat.bat"
+            Try
+                ' The batch file needs cmd.exe and Excel; off Windows starting it fails.
+                Form.Button00.PerformClick()
+            Catch ex As ComponentModel.Win32Exception
+            End Try
+            Dim Lines = File.ReadAllLines(Batch, Text.Encoding.GetEncoding("Shift_JIS"))
+            File.Delete(Batch)
+            ' DifferentProcessExcel (True by default) without Ctrl opens the book in a new Excel.
+            Assert.Contains("start excel /x  """ & Folder & "\book.xlsx""", Lines)
+        End Using
+    End Sub
+End Class
