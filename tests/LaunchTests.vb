@@ -16,10 +16,7 @@ Public Class LaunchTests
             Dim Form = StartFormMain()
             Form.Button00.PerformClick()
             Dim Output = Path.Combine(Folder, "out.txt")
-            Dim Waited = Stopwatch.StartNew()
-            Do Until File.Exists(Output) AndAlso File.ReadAllText(Output) <> "" OrElse Waited.ElapsedMilliseconds > 10000
-                Threading.Thread.Sleep(100)
-            Loop
+            WaitUntil(Function() File.Exists(Output) AndAlso File.ReadAllText(Output) <> "")
             Assert.Equal("hello" & vbLf, File.ReadAllText(Output))
 
             Form.Button01.PerformClick()

@@ -27,6 +27,15 @@ Public MustInherit Class TestEnvironment
         Return Form
     End Function
 
+    ''' <summary>Lets the program run (its timers tick) until the condition holds, 10 s at most.</summary>
+    Protected Shared Sub WaitUntil(ByVal Condition As Func(Of Boolean))
+        Dim Waited = Stopwatch.StartNew()
+        Do Until Condition() OrElse Waited.ElapsedMilliseconds > 10000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Open.Dispose()
