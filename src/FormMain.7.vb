@@ -202,8 +202,9 @@ Partial Public Class FormMain
         If System.IO.File.Exists(IconImagePathName & "\" & IconImageFileName) Then
             'ファイルが存在する場合
             ButtonArray(ButtonNumber).BackgroundImageLayout = ImageLayout.Zoom
-            ' Image.FromFile keeps the file open for as long as the image lives.
-            ButtonArray(ButtonNumber).BackgroundImage = Image.FromFile(IconImagePathName & "\" & IconImageFileName)
+            ' The file is read through a stream, which like Image.FromFile stays open for as long as
+            ' the image lives, so the path is opened as File.Exists above saw it (also under Mono).
+            ButtonArray(ButtonNumber).BackgroundImage = Image.FromStream(System.IO.File.OpenRead(IconImagePathName & "\" & IconImageFileName))
         ElseIf My.Settings("ButtonImage" & Bank & Bangou) = "" Then
             'ファイルが存在せず、参照するアイコンが未指定の場合
             ButtonArray(ButtonNumber).BackgroundImage = Nothing

@@ -4,8 +4,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the program's message boxes while a test runs, as its user would: each box shown is
-''' recorded in Messages and answered with the next button text given, or with its first button
-''' when no answer is left.
+''' recorded in Messages and answered with the next button text given when it has that button,
+''' else with its first button.
 ''' </summary>
 Public NotInheritable Class DialogAnswer
     Implements IDisposable
@@ -24,8 +24,12 @@ Public NotInheritable Class DialogAnswer
             If Box.GetType().Name <> "MessageBoxForm" OrElse Not Box.Visible Then Continue For
             Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
             Dim Buttons = Box.Controls.OfType(Of Button)().ToList()
-            Dim Answer As String = If(Answers.Count > 0, Answers.Dequeue(), Buttons(0).Text)
-            Buttons.First(Function(b) b.Text = Answer).PerformClick()
+            If Answers.Count > 0 AndAlso Buttons.Any(Function(b) b.Text = Answers.Peek()) Then
+                Dim Answer = Answers.Dequeue()
+                Buttons.First(Function(b) b.Text = Answer).PerformClick()
+            Else
+                Buttons(0).PerformClick()
+            End If
         Next
     End Sub
 

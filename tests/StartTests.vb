@@ -12,6 +12,7 @@ Public Class StartTests
             .ButtonPath101 = Folder
             .ButtonFile101 = "note.txt"
         End With
+        ModuleInitialize.ShowMode = False
         Using New DialogAnswer()
             Dim Form = StartFormMain()
 
@@ -27,6 +28,21 @@ Public Class StartTests
             ' Started without /Show and not after a ReStart, it hides to the tray.
             Application.DoEvents()
             Assert.False(Form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFormOffScreenIsOfferedThePlace300AndAReStartKeepsItShown()
+        AsToyBox.My.Settings.FormMain_Top = 0
+        AsToyBox.My.Settings.ReStart = True
+        Using Answer As New DialogAnswer("Yes")
+            Dim Form = StartFormMain()
+            Application.DoEvents()
+
+            Assert.Contains(Answer.Messages, Function(m) m.Contains("300,300"))
+            Assert.Equal(New Point(300, 300), Form.Location)
+            Assert.True(Form.Visible)
+            Assert.False(AsToyBox.My.Settings.ReStart)
         End Using
     End Sub
 End Class

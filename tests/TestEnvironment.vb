@@ -13,10 +13,14 @@ Public MustInherit Class TestEnvironment
             Value.SerializedValue = Value.Property.DefaultValue
             Value.Deserialized = False
         Next
-        ' Run-time state the modules keep between starts of the form.
-        ModuleInitialize.ShowMode = False
+        ' Run-time state the modules keep between starts of the form; the form stays shown, as
+        ' with /Show, so that its buttons can be clicked.
+        ModuleInitialize.ShowMode = True
         ModuleInitialize.FormSettingShowFlag = False
         ModuleInitialize.ButtonGuideFlag = False
+        ModuleInitialize.LogOutFlag = False
+        ModuleInitialize.FormMainFittingSetFlag = False
+        ModuleInitialize.FormMainFittingCount = 0
         AsToyBox.My.Settings.ButtonImagePath = Folder
     End Sub
 
@@ -35,6 +39,16 @@ Public MustInherit Class TestEnvironment
             Threading.Thread.Sleep(20)
         Loop
     End Sub
+
+    ''' <summary>Runs a member the framework raises (an event handler, OnActivated, ...).</summary>
+    Protected Shared Function Raise(ByVal Target As Object, ByVal Name As String, ParamArray Arguments() As Object) As Object
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim Type = Target.GetType()
+        Do Until Type.GetMethod(Name, Flags) IsNot Nothing
+            Type = Type.BaseType
+        Loop
+        Return Type.GetMethod(Name, Flags).Invoke(Target, Arguments)
+    End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
