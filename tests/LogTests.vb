@@ -1,0 +1,29 @@
+Public Class LogTests
+    Inherits TestEnvironment
+
+    <Fact>
+    Public Sub TheRunLogListsFoldersAndVariablesAndErrorsGoToTheErrorLog()
+        Dim Desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim Before = Directory.GetFiles(Desktop)
+        ' What /LogOut, /SDG and /EVG set.
+        ModuleInitialize.LogOutFlag = True
+        ModuleInitialize.SpecialDirectryGetFlag = True
+        ModuleInitialize.EnvironmentVariableGetFlag = True
+        AsToyBox.My.Settings.ButtonImagePath = Path.Combine(Folder, "NoSuchFolder")
+        Try
+            Using New DialogAnswer()
+                StartFormMain()
+            End Using
+        Finally
+            ModuleInitialize.SpecialDirectryGetFlag = False
+            ModuleInitialize.EnvironmentVariableGetFlag = False
+        End Try
+        Dim Read = Function(Name As String) File.ReadAllText(Name, Text.Encoding.GetEncoding("Shift_JIS"))
+        Dim RunLog = Read(Directory.GetFiles(Desktop, "* LogOut.txt").Single())
+        Assert.Contains("SpecialDirectryName", RunLog)
+        Assert.Contains("Process environment name", RunLog)
+        Assert.Contains("HOME", RunLog)
+        Dim ErrorLogs = Directory.GetFiles(Desktop, "*.txt").Except(Before).Where(Function(f) Not f.EndsWith(" LogOut.txt"))
+        Assert.Contains(ErrorLogs, Function(f) Read(f).Contains("NoSuchFolder"))
+    End Sub
+End Class
