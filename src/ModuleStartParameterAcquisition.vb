@@ -61,14 +61,6 @@ Module ModuleStartParameterAcquisition
 
                         My.Settings.FormAdmin_Top = 300
 
-                    Case "/?", "/H", UCase("/Help")     ' ヘルプメッセージを表示してアプリケーションを終了する
-
-                        ' End stops the process at once, so switches after the help switch are
-                        ' never read.
-                        MsgBox(HelpMessage, vbOKOnly Or vbInformation, DialogTitle)
-
-                        End
-
                     Case UCase("/FFS"), UCase("/FormMainFittingSet")
 
                         FormMainFittingSetFlag = True
@@ -198,6 +190,8 @@ Module ModuleStartParameterAcquisition
 
                     Case "/?", "/H", UCase("/Help")     ' ヘルプメッセージを表示してアプリケーションを終了する
 
+                        ' The help text is built in this pass, so it is shown here. End stops the
+                        ' process at once, so switches after the help switch are never read.
                         MsgBox(HelpMessage, vbOKOnly Or vbInformation, DialogTitle)
 
                         End
