@@ -2,8 +2,8 @@ Namespace My
 
     Partial Friend Class MyApplication
 
-        ' My.Settings is saved when the program ends, so values changed only in memory (ReStart
-        ' cleared after a restart, TickTime) are kept.
+        ' My.Settings is saved when the program ends, so what the program changes only in memory
+        ' (ReStart cleared, a run switched to DateTimeRunOff, TickTime) is kept.
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
@@ -13,6 +13,12 @@ Namespace My
         ' The program starts with FormMain as its main form.
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.AsToyBox.FormMain
+        End Sub
+
+        ' A ReStart has saved the settings already, and the new copy is reading them by now.
+        Protected Overrides Sub OnShutdown()
+            Me.SaveMySettingsOnExit = Not My.Settings.ReStart
+            MyBase.OnShutdown()
         End Sub
 
     End Class
