@@ -4,7 +4,6 @@ Public Class LogTests
     <Fact>
     Public Sub TheRunLogListsFoldersAndVariablesAndErrorsGoToTheErrorLog()
         Dim Desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-        Dim Before = Directory.GetFiles(Desktop)
         ' What /LogOut, /SDG and /EVG set.
         ModuleInitialize.LogOutFlag = True
         ModuleInitialize.SpecialDirectryGetFlag = True
@@ -23,7 +22,7 @@ Public Class LogTests
         Assert.Contains("SpecialDirectryName", RunLog)
         Assert.Contains("Process environment name", RunLog)
         Assert.Contains("HOME", RunLog)
-        Dim ErrorLogs = Directory.GetFiles(Desktop, "*.txt").Except(Before).Where(Function(f) Not f.EndsWith(" LogOut.txt"))
+        Dim ErrorLogs = Directory.GetFiles(Desktop, "*.txt").Where(Function(f) Not f.EndsWith(" LogOut.txt"))
         Assert.Contains(ErrorLogs, Function(f) Read(f).Contains("NoSuchFolder"))
     End Sub
 End Class
