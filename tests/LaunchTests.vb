@@ -3,8 +3,7 @@ Public Class LaunchTests
 
     <Fact>
     Public Sub ClickStartsTheButtonsProgramAndAMissingFileIsReported()
-        File.WriteAllText(Path.Combine(Folder, "tool.sh"), "#!/bin/sh" & vbLf & "echo ""$*"" > """ & Folder & "/out.txt""" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(Folder, "tool.sh") & """").WaitForExit()
+        WriteScript("tool.sh", "echo ""$*"" > """ & Folder & "/out.txt""")
         With AsToyBox.My.Settings
             .ButtonPath100 = Folder
             .ButtonFile100 = "tool.sh"

@@ -3,8 +3,7 @@ Public Class ScheduledRunTests
 
     <Fact>
     Public Sub DueRunsStartTheirProgramAndAreSwitchedOffOrReArmedAndAClickRunsAtOnce()
-        File.WriteAllText(Path.Combine(Folder, "run.sh"), "#!/bin/sh" & vbLf & "touch """ & Folder & "/$1.ran""" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(Folder, "run.sh") & """").WaitForExit()
+        WriteScript("run.sh", "touch """ & Folder & "/$1.ran""")
         Dim Past = Format(Now.AddMinutes(-1), "yyyy/MM/dd HH:mm:ss")
         With AsToyBox.My.Settings
             For Each Run In {"0", "1", "2"}

@@ -31,6 +31,12 @@ Public MustInherit Class TestEnvironment
         Return Form
     End Function
 
+    ''' <summary>Writes an executable shell script of one command into Folder.</summary>
+    Protected Sub WriteScript(ByVal Name As String, ByVal Command As String)
+        File.WriteAllText(Path.Combine(Folder, Name), "#!/bin/sh" & vbLf & Command & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(Folder, Name) & """").WaitForExit()
+    End Sub
+
     ''' <summary>Lets the program run (its timers tick) until the condition holds, 10 s at most.</summary>
     Protected Shared Sub WaitUntil(ByVal Condition As Func(Of Boolean))
         Dim Waited = Stopwatch.StartNew()
