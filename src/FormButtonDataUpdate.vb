@@ -337,7 +337,8 @@ Public Class FormButtonDataUpdate
             ' While the checkbox is checked, its own text is read and rewritten; TextBoxParameter
             ' is left untouched until the box is toggled.
             DateYyyy = Val(Microsoft.VisualBasic.Left(CheckBoxParameter.Text, 4))
-            ' Only the month moves. The day is carried over unchanged, so 01/31 becomes 02/31.
+            ' Only the month moves. A day past the new month's end becomes its last day, so 01/31
+            ' becomes 02/29 or 02/28.
             DateMm = Val(Mid$(CheckBoxParameter.Text, 6, 2)) + 1
             DateDd = Val(Mid$(CheckBoxParameter.Text, 9, 2))
             TimeHhMmSs = Microsoft.VisualBasic.Right(CheckBoxParameter.Text, 8)
@@ -353,6 +354,7 @@ Public Class FormButtonDataUpdate
             DateMm = 1
             DateYyyy = DateYyyy + 1
         End If
+        DateDd = Math.Min(DateDd, Date.DaysInMonth(DateYyyy, DateMm))
 
         If CheckBoxParameter.Checked = True Then    'Check が入ったらTextBox
             ' Adding 100 and keeping the last two digits zero-pads: 5 gives "105", which gives

@@ -79,7 +79,7 @@ Module FunctionEnvironmentVariableChange
                                 "      CallModule = " & CallModule & vbCrLf &
                                 "OriginalPathName = " & OriginalPathName & vbCrLf &
                                 "        ItemName = " & ItemName & vbCrLf &
-                                "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                                "       CallCount = " & CallCount.ToString & vbCrLf &
                                 "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                                 "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                                 "項目名  " & ItemName & vbCrLf
@@ -121,7 +121,7 @@ Module FunctionEnvironmentVariableChange
                             "      CallModule = " & CallModule & vbCrLf &
                             "OriginalPathName = " & OriginalPathName & vbCrLf &
                             "        ItemName = " & ItemName & vbCrLf &
-                            "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                            "       CallCount = " & CallCount.ToString & vbCrLf &
                             "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                             "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                             "項目名  " & ItemName & vbCrLf & vbCrLf
@@ -162,7 +162,7 @@ Module FunctionEnvironmentVariableChange
                             "      CallModule = " & CallModule & vbCrLf &
                             "OriginalPathName = " & OriginalPathName & vbCrLf &
                             "        ItemName = " & ItemName & vbCrLf &
-                            "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                            "       CallCount = " & CallCount.ToString & vbCrLf &
                             "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                             "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                             "項目名  " & ItemName & vbCrLf

@@ -14,7 +14,8 @@ Module FunctionFindExecutablePath
     ''' </summary>
     Public Function FuncFindExecutableFile(ByVal fileName As String) As String
 
-        Dim lpResult As New StringBuilder(255)
+        ' FindExecutable writes up to MAX_PATH (260) characters into lpResult.
+        Dim lpResult As New StringBuilder(260)
 
         ' FindExecutable returns 32 or less on failure.
         If (FindExecutable(fileName, Nothing, lpResult) <= 32) Then

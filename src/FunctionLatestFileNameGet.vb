@@ -87,12 +87,12 @@ Module FunctionLatestFileNameGet
 
         If Directory.Exists(Drive) Then
 
-            Dim Di As IO.DirectoryInfo = New IO.DirectoryInfo(PathNameDir)
-
-            ' 「フォルダ名\検索パターン.拡張子」のファイルを列挙する
-            Dim FindFileNames As IEnumerable(Of IO.FileInfo) = Di.EnumerateFiles(SearchPattern + ExtentionNameDir, IO.SearchOption.TopDirectoryOnly)
-
             Try
+                Dim Di As IO.DirectoryInfo = New IO.DirectoryInfo(PathNameDir)
+
+                ' 「フォルダ名\検索パターン.拡張子」のファイルを列挙する
+                Dim FindFileNames As IEnumerable(Of IO.FileInfo) = Di.EnumerateFiles(SearchPattern + ExtentionNameDir, IO.SearchOption.TopDirectoryOnly)
+
                 ' Mid reads "-" plus one character, so only offsets 0 to 9 can be chosen. With no
                 ' "-" in the name, the start is 0 and Mid throws, which the Catch below reports.
                 Dim FileNumber As Integer = Val(Mid(FileNameTemp, InStrRev(FileNameTemp, "-"), 2))

@@ -44,7 +44,9 @@ Module FunctionRunAsAdmin
 
         Try
             ' Blocks the caller until the started program exits.
-            Process.Start(psi).WaitForExit()
+            Using Started As Process = Process.Start(psi)
+                Started.WaitForExit()
+            End Using
             Return True
         Catch ex As Win32Exception
             Return False

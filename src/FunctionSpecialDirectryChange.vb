@@ -57,7 +57,7 @@ Module FunctionSpecialDirectryChange
             If WorkDataIndex1 = 0 And WorkDataIndex2 = Len(ReturnData) - 1 Then
                 BeforeString = ReturnData
                 AfterDtring = FuncSpecialDirectryConvert(ThisMedhodName, BeforeString)
-                MsgBox("'" & AfterDtring & "'")
+                LogOut(ThisMedhodName, "'" & AfterDtring & "'")
                 ReturnData = AfterDtring
 
                 If BeforeString = AfterDtring Or AfterDtring = "" Then
@@ -68,7 +68,7 @@ Module FunctionSpecialDirectryChange
                                   & "      CallModule = " & CallModule & vbCrLf _
                                   & "OriginalPathName = " & OriginalPathName & vbCrLf _
                                   & "        ItemName = " & ItemName & vbCrLf _
-                                  & "       CallCount = " & CallCount.ToString & CallCount + 1 & vbCrLf _
+                                  & "       CallCount = " & CallCount.ToString & vbCrLf _
                                   & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                   & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                   & "項目名  " & ItemName & vbCrLf _
@@ -107,7 +107,7 @@ Module FunctionSpecialDirectryChange
                                     & "      CallModule = " & CallModule & vbCrLf _
                                     & "OriginalPathName = " & OriginalPathName & vbCrLf _
                                     & "        ItemName = " & ItemName & vbCrLf _
-                                    & "       CallCount = " & CallCount.ToString & CallCount + 1 & vbCrLf _
+                                    & "       CallCount = " & CallCount.ToString & vbCrLf _
                                     & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                     & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                     & "項目名  " & ItemName & vbCrLf & vbCrLf _
@@ -147,7 +147,7 @@ Module FunctionSpecialDirectryChange
                                     & "      CallModule = " & CallModule & vbCrLf _
                                     & "OriginalPathName = " & OriginalPathName & vbCrLf _
                                     & "        ItemName = " & ItemName & vbCrLf _
-                                    & "       CallCount = " & CallCount.ToString & CallCount + 1 & vbCrLf _
+                                    & "       CallCount = " & CallCount.ToString & vbCrLf _
                                     & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                     & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                     & "項目名  " & ItemName & vbCrLf _

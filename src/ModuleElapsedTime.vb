@@ -42,7 +42,8 @@ Module ModuleElapsedTime
             Dim DateTimeStar As Date = New Date(CLng(DateTimeStart))
             '時間計測
             Dim DateTime_ As TimeSpan = New Date(CLng(DateTimeStop)) - DateTimeStar
-            Dim DateDifference As String = DateTime_.ToString
+            ' Days without padding, then hhmmss: 2 days 03:04:05 gives "2030405".
+            Dim DateDifference As String = DateTime_.ToString("dhhmmss")
             '時間計測用に書式整形
             DateDifference = Right(DateDifference, Len(DateDifference) - InStr(DateDifference, "."))
             Dim DateOnly As String = Left(DateDifference, Len(DateDifference) - 6)

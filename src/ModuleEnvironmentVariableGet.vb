@@ -200,7 +200,7 @@ Module ModuleEnvironmentVariableGet
                     strEnvironmentValue = Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))
                     ' With no semicolon, InStr returns 0, so strEnvironmentValue is empty and Max
                     ' keeps the length at 0 instead of -1. The Right call below then keeps the
-                    ' whole value as the single last entry.
+                    ' whole value as the single last entry, and the flag set above stays.
                     FolderNameDummy = Left(strEnvironmentValue, Max(Len(strEnvironmentValue) - 1, 0))
                     ' PATHEXT holds file extensions, not paths, so neither the value nor its
                     ' entries are checked, and all of them get "-".
@@ -209,7 +209,7 @@ Module ModuleEnvironmentVariableGet
                         PathExtensionFlag = True
                         '2021/08/30 PATHEXT 専用
                         DrctFlag = "-"
-                    Else
+                    ElseIf strEnvironmentValue <> "" Then
                         If Directory.Exists(FolderNameDummy) Or File.Exists(FolderNameDummy) Then
                             DrctFlag = "O"
                         Else
@@ -220,10 +220,10 @@ Module ModuleEnvironmentVariableGet
 
                     Teisuuwoatukauhennsuu = Microsoft.VisualBasic.Right(Teisuuwoatukauhennsuu, Len(Teisuuwoatukauhennsuu) - InStr(2, Teisuuwoatukauhennsuu, ";"))
                     ' Each middle entry is checked without its semicolon but shown with it, on its
-                    ' own line after 80 spaces and its flag.
+                    ' own line after 80 spaces and its flag. An empty entry is a lone ";".
                     Do While (InStr(Teisuuwoatukauhennsuu, ";") <> 0)
 
-                        FolderNameDummy = Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))
+                        FolderNameDummy = Left(Teisuuwoatukauhennsuu, InStr(Teisuuwoatukauhennsuu, ";"))
                         FolderNameDummy = Microsoft.VisualBasic.Left(FolderNameDummy, Microsoft.VisualBasic.Len(FolderNameDummy) - 1)
 
                         If PathExtensionFlag Then
@@ -238,8 +238,8 @@ Module ModuleEnvironmentVariableGet
 
                         strEnvironmentValue = strEnvironmentValue & vbNewLine &
                                                        Space(80) & ExistsFlag &
-                                                       "  " & Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))
-                        Teisuuwoatukauhennsuu = Right(Teisuuwoatukauhennsuu, Len(Teisuuwoatukauhennsuu) - InStr(2, Teisuuwoatukauhennsuu, ";"))
+                                                       "  " & Left(Teisuuwoatukauhennsuu, InStr(Teisuuwoatukauhennsuu, ";"))
+                        Teisuuwoatukauhennsuu = Right(Teisuuwoatukauhennsuu, Len(Teisuuwoatukauhennsuu) - InStr(Teisuuwoatukauhennsuu, ";"))
 
                     Loop
                     FolderNameDummy = Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))

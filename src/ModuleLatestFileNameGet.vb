@@ -13,7 +13,7 @@ Module ModuleLatestFileNameGet
     '    Description  : 対象のパスファイル名(File名を"*Latest*"で置き換える）から
     '                 : 最新の更新日のファイル名を戻す。
     ' *********************************************************************************
-    Sub xxxLatestFileNameGet(ByVal CallModule As String, ByVal TargetPathfileName As String)
+    Sub xxxLatestFileNameGet(ByVal CallModule As String, ByRef TargetPathfileName As String)
 
         ' **************************************
         '  変数名の定義

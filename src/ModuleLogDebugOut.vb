@@ -16,8 +16,7 @@ Module ModuleLogDebugOut
     Dim DebugOutPathName = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
     Dim DebugOutFileName = ""
     ''' <summary>
-    ''' This is evaluated once, at module start. Every line therefore carries that day's name, even
-    ''' after midnight.
+    ''' The day's name, taken again for each line so that it follows the date past midnight.
     ''' </summary>
     Dim DayOfWeek As String = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
     Dim DebugOutFlag As Boolean = False
@@ -40,6 +39,7 @@ Module ModuleLogDebugOut
         ' **  処理の開始
         ' **************************************
         If DebugOutFlag Or LogDebugOutFlag Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
             ' The file name is fixed on the first write, and later calls append to the same file.
             If DebugOutFileName = "" Then
                 DebugOutFileName = ProgramTitle + " " + Format(Now, "yyyy_MM_dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH_mm_ss") + " DebugOut.txt"

@@ -23,6 +23,10 @@ Module ModuleLogErrorOut
     ''' Ensures the header is written only once per run.
     ''' </summary>
     Dim HeaderOutFlag As Boolean = False
+    ''' <summary>
+    ''' Set while a failed write is logged once more, so that a second failure returns to End.
+    ''' </summary>
+    Dim RetryOutFlag As Boolean = False
 
     Sub LogErrorOut(ByVal CallModule As String, ByVal LogErrorOutData As String)
 
@@ -50,28 +54,31 @@ Module ModuleLogErrorOut
 
         Try
 
-            Dim SwErrorLogOut = New StreamWriter(LogErrorOutPathName + "\" + LogErrorOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            Using SwErrorLogOut = New StreamWriter(LogErrorOutPathName + "\" + LogErrorOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
-            ' ヘッダ情報の出力（エラーログファイルに１度だけ行う）
-            If HeaderOutFlag = False Then
-                HeaderOutFlag = True
-                SwErrorLogOut.Write(DialogTitle + vbCrLf)
-                SwErrorLogOut.Write(vbCrLf)
-            End If
+                ' ヘッダ情報の出力（エラーログファイルに１度だけ行う）
+                If HeaderOutFlag = False Then
+                    HeaderOutFlag = True
+                    SwErrorLogOut.Write(DialogTitle + vbCrLf)
+                    SwErrorLogOut.Write(vbCrLf)
+                End If
 
-            ' Text starting with six dashes is written as a separator line without a timestamp.
-            If Left(LogErrorOutData, 6) = "------" Then
-                SwErrorLogOut.Write(LogErrorOutData + vbCrLf)
-            Else
-                SwErrorLogOut.Write(Format(Now, "yyyy/MM/dd") + "  " + Date.Now.ToString("HH:mm:ss.fff") + "  " + LogErrorOutData + vbCrLf)
-            End If
+                ' Text starting with six dashes is written as a separator line without a timestamp.
+                If Left(LogErrorOutData, 6) = "------" Then
+                    SwErrorLogOut.Write(LogErrorOutData + vbCrLf)
+                Else
+                    SwErrorLogOut.Write(Format(Now, "yyyy/MM/dd") + "  " + Date.Now.ToString("HH:mm:ss.fff") + "  " + LogErrorOutData + vbCrLf)
+                End If
 
-            SwErrorLogOut.Close()
+                SwErrorLogOut.Close()
+            End Using
 
         Catch ex As System.Exception
 
-            ' A failed write shows the error in a message box, logs it through this same routine
-            ' and then ends the whole application with End.
+            ' A failed write shows the error in a message box, tries once to log it through this
+            ' same routine and then ends the whole application with End.
+            If RetryOutFlag Then Exit Sub
+            RetryOutFlag = True
             DialogMessage = " ■ ModuleName = " + xxSubName + " LineNumber = 59" + vbCrLf + ex.Message
             DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)   ' アラームメッセージとしてエラーの内容を表示
             Call LogErrorOut(xxSubName, DialogMessage)

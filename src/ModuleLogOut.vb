@@ -13,7 +13,7 @@ Module ModuleLogOut
     Dim LogOutPathName As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
     Dim LogOutFileName As String = ""
     ''' <summary>
-    ''' This is set once at module start, so the day name does not change after midnight.
+    ''' The day's name, taken again for each line so that it follows the date past midnight.
     ''' </summary>
     Dim DayOfWeek As String = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
@@ -35,6 +35,7 @@ Module ModuleLogOut
         ' **  処理の開始
         ' **************************************
         If LogOutFlag Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
             ' The file name is fixed on the first write, and later calls append to it.
             If LogOutFileName = "" Then
                 LogOutFileName = ProgramTitle + " " + Format(Now, "yyyy_MM_dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH_mm_ss") + " LogOut.txt"

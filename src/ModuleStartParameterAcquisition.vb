@@ -30,11 +30,10 @@ Module ModuleStartParameterAcquisition
 
                 ExecutePathFileName = TempArg
                 ' Example: "C:\Tools\App.exe" gives path "C:\Tools", file "App.exe" and base name
-                ' "App". The path needs a "\" and the file name a ".", because InStrRev returns 0
-                ' without one and Left then gets -1 and throws.
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
+                ' "App". A bare "App" gives an empty path and the base name "App".
+                ExecutePathName = Left(ExecutePathFileName, Math.Max(InStrRev(ExecutePathFileName, "\") - 1, 0))
                 ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                ExecuteBaseName = IO.Path.GetFileNameWithoutExtension(ExecuteFileName)
 
             Else
 
@@ -146,6 +145,7 @@ Module ModuleStartParameterAcquisition
         Next
 
         Counter = 0
+        CommandLineArgumentAll = ""
 
         ' Second pass: the help and guide texts are built here from the executable's file name,
         ' before any later switch can show them.
@@ -158,9 +158,9 @@ Module ModuleStartParameterAcquisition
                 End If
 
                 ExecutePathFileName = TempArg
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
+                ExecutePathName = Left(ExecutePathFileName, Math.Max(InStrRev(ExecutePathFileName, "\") - 1, 0))
                 ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                ExecuteBaseName = IO.Path.GetFileNameWithoutExtension(ExecuteFileName)
 
                 HelpMessage = "タスクトレイに常駐するランチャーソフトです。" & vbNewLine & "" & vbNewLine & "    ボタンの登録が非常に面倒です。" & vbNewLine & "" & vbNewLine & ExecuteFileName & " [ /Show ] [ /F ] [ /H ] " & vbNewLine & "" & vbNewLine & "/S  または  /Show" & vbNewLine & "    起動時にフォームを表示したままにします。" & vbNewLine & "" & vbNewLine & "/F  または  /FormPositionReset" & vbNewLine & "    フォームの表示位置をリセットします。" & vbNewLine & "" & vbNewLine & "/H  または  /Help  /?" & vbNewLine & "    簡易説明を表示します。（この画面）"
 
@@ -196,17 +196,17 @@ Module ModuleStartParameterAcquisition
 
                         End
 
-                    Case UCase("/FormMainFitting=True")
+                    Case UCase("/FF=True"), UCase("/FormMainFitting=True")
 
                         My.Settings.FormMainFitting = True
                         My.Settings.Save()
 
-                    Case UCase("/FormMainFitting=False")
+                    Case UCase("/FF=False"), UCase("/FormMainFitting=False")
 
                         My.Settings.FormMainFitting = False
                         My.Settings.Save()
 
-                    Case UCase("/FormMainFittingSet")
+                    Case UCase("/FFS"), UCase("/FormMainFittingSet")
 
                         FormMainFittingSetFlag = True
 

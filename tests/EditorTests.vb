@@ -71,6 +71,7 @@ Public Class EditorTests
             Assert.Equal("2024/05/01 10:00:00", StepOf(Editor.Button1d, "2024/04/30 10:00:00"))
             Assert.Equal("2025/01/01 10:00:00", StepOf(Editor.Button1d, "2024/12/31 10:00:00"))
             Assert.Equal("2025/01/15 08:00:00", StepOf(Editor.Button1M, "2024/12/15 08:00:00"))
+            Assert.Equal("2025/02/28 08:00:00", StepOf(Editor.Button1M, "2025/01/31 08:00:00"))
             Assert.Equal("2024/12/15 00:10:00", StepOf(Editor.Button1H, "2024/12/15 23:10:00"))
             Assert.Equal("2024/12/15 08:05:00", StepOf(Editor.Button10m, "2024/12/15 08:55:00"))
             Assert.Equal("2024/12/15 08:00:00", StepOf(Editor.Button1Min, "2024/12/15 08:59:00"))

@@ -53,6 +53,14 @@ Public Class RuleTests
             Assert.Equal(Folder & "\log_" & Format(Today, "yyyy_MM_dd") & ".txt", FuncTodayFileNameGet("test", Folder & "\log_*yyyy_mm_dd*-0.txt", "100"))
             Assert.Equal(Folder & "\log_" & Format(Today.AddDays(-1), "yyyy_MM_dd") & ".txt", FuncTodayFileNameGet("test", Folder & "\log_*yyyy_mm_dd*-1.txt", "100"))
         End Using
+        Dim Latest = Folder & "\rep*Latest*.txt"
+        xxxLatestFileNameGet("test", Latest)
+        Assert.Equal(Path.Combine(Folder, "rep3.txt"), Latest)
+        ' A folder that does not exist is reported, and the path comes back as it was.
+        Using Answer As New DialogAnswer()
+            Assert.Equal(Folder & "\none\rep*Latest*-0.txt", FuncLatestFileNameGet("test", Folder & "\none\rep*Latest*-0.txt", "100"))
+            Assert.Single(Answer.Messages)
+        End Using
     End Sub
 
     <Fact>
@@ -68,5 +76,9 @@ Public Class RuleTests
         Assert.Equal("1:2:6", FuncSerialToHHMMSS("test", 3726, "H:M:S"))
         Assert.Equal("3726", FuncHHMMSStoSerial("test", "01:02:06", "HH:MM:SS"))
         Assert.Equal("86399", FuncHHMMSStoSerial("test", "23:59:59", "H:M:S"))
+        ElapsedTime("test", "0", New TimeSpan(1, 2, 3, 4).Ticks.ToString, False, False, True, "")
+        Assert.Equal("1.02ﾟ03'04""", LapDateTime)
+        ElapsedTime("test", "0", New TimeSpan(0, 0, 1, 7).Ticks.ToString, False, True, True, " ")
+        Assert.Equal("1: 07", LapDateTime)
     End Sub
 End Class

@@ -25,6 +25,7 @@ Public Class StartTests
             Assert.False(Form.Button02.Enabled)
             Assert.Equal(Color.LightGray, Form.Button02.BackColor)
             Assert.Equal("tool.sh" & vbCrLf, Form.ToolTip.GetToolTip(Form.Button00))
+            Assert.Equal(String.Join(" ", Environment.GetCommandLineArgs().Skip(1)) & " ", ModuleInitialize.CommandLineArgumentAll)
             ' Started without /Show and not after a ReStart, it hides to the tray.
             Application.DoEvents()
             Assert.False(Form.Visible)

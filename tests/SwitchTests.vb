@@ -3,9 +3,9 @@ Public Class SwitchTests
 
     <Fact>
     Public Sub SwitchesGivenAtTheStartAreSavedAtOnce()
-        ' The program as its user starts it, with a home of its own; /ShadowDot=3 is saved last.
-        Dim Program As New ProcessStartInfo("mono") With {.UseShellExecute = False}
-        Program.Arguments = """" & Path.GetDirectoryName(GetType(FormMain).Assembly.Location) & "/.\AsToyBox.exe"" /FormShadow=True /FF=True /ShadowDot=3"
+        ' The program started by its bare name, with a home of its own; /ShadowDot=3 is saved last.
+        Dim Program As New ProcessStartInfo("mono", "AsToyBox.exe /FormShadow=True /FF=True /ShadowDot=3") With {.UseShellExecute = False}
+        Program.WorkingDirectory = Path.GetDirectoryName(GetType(FormMain).Assembly.Location)
         Program.EnvironmentVariables("HOME") = Folder
         Program.EnvironmentVariables("UserProfile") = Folder
         Directory.CreateDirectory(Path.Combine(Folder, "Desktop"))

@@ -14,7 +14,7 @@
 #define SE_ERR_FNF 2
 #define SE_ERR_NOASSOC 31
 #define FOUND 33
-#define RESULT_SIZE 255 /* the caller's StringBuilder(255) */
+#define RESULT_SIZE 260 /* MAX_PATH, the caller's StringBuilder(260) */
 
 int FindExecutable(const char *file, const char *directory, char *result)
 {
