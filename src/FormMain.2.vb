@@ -39,7 +39,7 @@ Partial Public Class FormMain
                         ' the two bounds, such as "DateTimeRunOn12", not just the ten names ending
                         ' in a digit.
                         Case "DateTimeAlarm", "DateTimeRunOn0" To "DateTimeRunOn9"
-                            If DateTimeArrayMax < DateTimeArrayCount Then
+                            If DateTimeArrayMax <= DateTimeArrayCount Then
                                 DialogMessage = "アラームの設定数が " & DateTimeArrayMax.ToString & "件を超えました。" & vbCrLf & vbCrLf & "    Button" & LoopBank & LoopBangou & " のアラームは無視して継続します。"
                                 ' Tick events stop while the modal box is open and resume once it
                                 ' closes. The same pattern surrounds every message box here.
@@ -48,7 +48,6 @@ Partial Public Class FormMain
                                 TimerInterval.Enabled = True
                             Else
                                 DateTimeArrayCount += 1
-                                DateTimeArrayMax = DateTimeArrayCount
                                 Try
                                     ' The count is raised before storing, so entries start at
                                     ' index 1 and slot 0 is never filled.
@@ -100,6 +99,7 @@ Partial Public Class FormMain
             ' The bitmap serves only for its size, so the maximized form is limited to the primary
             ' screen's bounds.
             Me.MaximumSize = scrBmp.Size
+            scrBmp.Dispose()
         End If
 
         '色分離
@@ -158,7 +158,7 @@ Partial Public Class FormMain
                     "        はい" & vbTab & " 無視して継続" & vbCrLf & _
                     "      いいえ" & vbTab & " 終了"
                     TimerInterval.Enabled = False
-                    DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbCritical + vbYesNo, DialogTitle)
+                    DialogAnswer = MsgBox(DialogMessage, vbCritical + vbYesNo, DialogTitle)
                     TimerInterval.Enabled = True
                     Select Case DialogAnswer
                         Case vbYes
@@ -175,14 +175,15 @@ Partial Public Class FormMain
                     "        はい" & vbTab & " 無視して継続" & vbCrLf & _
                     "      いいえ" & vbTab & " 終了"
                     TimerInterval.Enabled = False
-                    DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbCritical + vbYesNo, DialogTitle)
+                    DialogAnswer = MsgBox(DialogMessage, vbCritical + vbYesNo, DialogTitle)
                     TimerInterval.Enabled = True
+                    ' Yes moves on to the next button; any other answer closes the form and the
+                    ' exception propagates.
                     Select Case DialogAnswer
                         Case vbYes
                         Case Else : Me.Close()
+                            Throw
                     End Select
-                    ' The exception propagates after the dialog whichever answer was chosen.
-                    Throw
                 End Try
             End If
         Next

@@ -630,9 +630,8 @@ Partial Public Class FormMain
 
                 TimerInterval.Enabled = True
 
-                ' Close does not leave this method. After Cancel, the desktop fallback and the
-                ' rest of the load still run.
-                If DialogAnswer = vbCancel Then Me.Close()
+                ' Cancel closes the form, and Exit Sub stops the rest of the load.
+                If DialogAnswer = vbCancel Then Me.Close() : Exit Sub
 
                 ' DesktopDirectory is the physical desktop folder of the current user.
                 CpuTempLogPathName _
@@ -802,8 +801,8 @@ Partial Public Class FormMain
 
             TimerInterval.Enabled = False
 
-            ' OkCancel lets the user abandon the fitting. Cancel calls Close, yet the logging
-            ' below still runs.
+            ' OkCancel lets the user abandon the fitting. Cancel closes the form and ends the
+            ' load.
             DialogAnswer = MsgBox( _
                                     DialogMessage _
                                     , MsgBoxStyle.Information _
@@ -814,7 +813,7 @@ Partial Public Class FormMain
 
             '  キャンセル なら
             '
-            If DialogAnswer = vbCancel Then Me.Close()
+            If DialogAnswer = vbCancel Then Me.Close() : Exit Sub
 
             '  フォーム メインの 柔軟対応 設定のログ
             '

@@ -82,7 +82,7 @@ Partial Public Class FormMain
                 ParameterExists = False
             ElseIf ParameterExists = False Then
                 If InStr(ParameterValue, " ") <> 0 Then
-                    ParameterExists = File.Exists("""" & ParameterValue & """")
+                    ParameterExists = File.Exists(ParameterValue)
                 Else
                     ParameterExists = File.Exists(ParameterValue)
                 End If

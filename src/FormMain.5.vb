@@ -117,7 +117,7 @@ Partial Public Class FormMain
                             CheckRunPath = My.Settings.Item("RunPath" & CheckRunbangou)
                             CheckRunFile = My.Settings.Item("RunFile" & CheckRunbangou)
 
-                            If VarFileExistFlag = System.IO.Directory.Exists(CheckRunPath & "\" & CheckRunFile) Then
+                            If System.IO.File.Exists(CheckRunPath & "\" & CheckRunFile) Then
                                 CheckRunExistFlag = True
                             End If
                         End If
@@ -158,7 +158,7 @@ Partial Public Class FormMain
                                         DialogMessage & vbNewLine &
                                         "------------------------------------------------------------------------------" & vbNewLine)
                                 TimerInterval.Enabled = False
-                                DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, DialogTitle)
+                                DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, DialogTitle)
                                 TimerInterval.Enabled = True
                                 If DialogAnswer = MsgBoxResult.Cancel Then
                                     ' Cancel skips only this rule's colouring. The remaining rules
@@ -173,7 +173,7 @@ Partial Public Class FormMain
                                         DialogMessage & vbNewLine &
                                         "------------------------------------------------------------------------------" & vbNewLine)
                             TimerInterval.Enabled = False
-                            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, DialogTitle)
+                            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, DialogTitle)
                             TimerInterval.Enabled = True
                             If DialogAnswer = MsgBoxResult.Cancel Then
                                 AttTokiSyoriStopCheck = True

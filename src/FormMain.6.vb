@@ -392,8 +392,8 @@ Partial Public Class FormMain
         End If
 
         If LCase(RExtention) = "lnk" Then
-            ' The parameter is appended directly to the shortcut path.
-            System.Diagnostics.Process.Start(RunPathFileName & RunParame)
+            ' The parameter is passed to the shortcut as its argument list.
+            System.Diagnostics.Process.Start(RunPathFileName, RunParame)
         ElseIf RunParame = "" Then
             ' 相対パスの有る場合、実行ファイルが見つからない為ここでフルパスに変換。
             Dim Drive_Name As String = ""
@@ -425,9 +425,9 @@ Partial Public Class FormMain
             ' Both names are initialised to "" and never changed, so this branch is always taken
             ' when there is no parameter.
             If Drive_Name = "" And Folder_Path = "" Then
-                ' This test is case-sensitive, unlike the Select above. "BOOK.XLSX" goes to
-                ' Process.Start instead of the batch file.
-                If RExtention = "xls" OrElse RExtention = "xlsm" OrElse RExtention = "xlsx" Then
+                ' Like the Select above, the extension is compared in lower case, so "BOOK.XLSX"
+                ' also goes through the batch file.
+                If LCase(RExtention) = "xls" OrElse LCase(RExtention) = "xlsm" OrElse LCase(RExtention) = "xlsx" Then
                     '======================================================================================================================
                     Dim BatFullName As String = ExecutePathName & "\" & ExecuteBaseName & ".ExcelBat.bat"
                     ' The batch file is overwritten on each launch. Shift_JIS lets cmd show the

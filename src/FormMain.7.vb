@@ -139,12 +139,13 @@ Partial Public Class FormMain
                     SecondParameter = 0
                     tmpParameter = ""
                     ' Each pass replaces the first #...# pair and then rescans the whole string. A
-                    ' converted value that itself contains # is therefore converted again, and
-                    ' every # must have a closing #.
+                    ' converted value that itself contains # is therefore converted again. A # with
+                    ' no closing # ends the conversion and stays as it is.
                     Do While InStr(ExeParameter, "#") <> 0
                         FirstParameter = InStr(ExeParameter, "#")
 
                         SecondParameter = InStr(FirstParameter + 1, ExeParameter, "#")
+                        If SecondParameter = 0 Then Exit Do
 
                         StartParameter = Strings.Left(ExeParameter, FirstParameter - 1)
 
@@ -435,9 +436,10 @@ Partial Public Class FormMain
                         LogOut(ModuleName, ModuleName & "  Line 2790 , " & FuncCurrentLineNumberGet(2802) & "  " & CpuTempLogPathName & "\" & CpuTempLogFileName)
                         ' Appends to the log in Shift_JIS. Each line holds time, milliseconds and
                         ' label text, e.g. "12:34:56","789","40ﾟC".
-                        Dim sw As New System.IO.StreamWriter(CpuTempLogPathName & "\" & CpuTempLogFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
-                        sw.WriteLine("""" & Format(Now(), "HH:mm:ss") & """,""" & Format(Now(), "fff") & """,""" & LabelCpuTemp.Text & """")
-                        sw.Close()
+                        Using sw As New System.IO.StreamWriter(CpuTempLogPathName & "\" & CpuTempLogFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
+                            sw.WriteLine("""" & Format(Now(), "HH:mm:ss") & """,""" & Format(Now(), "fff") & """,""" & LabelCpuTemp.Text & """")
+                            sw.Close()
+                        End Using
                     Catch ex As Exception
                         ' A write failure turns logging off for the rest of the session.
                         CpuTempErrorFlag = True

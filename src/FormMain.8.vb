@@ -133,9 +133,9 @@ Partial Public Class FormMain
         WindowsRunningHour = Int(WindowsTickTime / 3600)
         WindowsRunningMinute = Int((WindowsTickTime - WindowsRunningHour * 3600) / 60) ' 残りを秒から分に…
         WindowsRunningSecond = WindowsTickTime - WindowsRunningHour * 3600 - WindowsRunningMinute * 60     ' 残りを分から秒へ
-        ' Each part is padded to two digits. For example, 3726 s gives 1 h, 2 m and 6 s, shown as
-        ' 01ﾟ 02' 06".
-        WindowsRunningString = Microsoft.VisualBasic.Right(("0" & Trim(Str(WindowsRunningHour))), 2) & "ﾟ " & Microsoft.VisualBasic.Right(("0" & Trim(Str(WindowsRunningMinute))), 2) & "' " & Microsoft.VisualBasic.Right(("0" & Trim(Str(WindowsRunningSecond))), 2) & """"
+        ' Each part is padded to two digits, and hours keep all their digits. For example, 3726 s
+        ' gives 1 h, 2 m and 6 s, shown as 01ﾟ 02' 06".
+        WindowsRunningString = Format(WindowsRunningHour, "00") & "ﾟ " & Microsoft.VisualBasic.Right(("0" & Trim(Str(WindowsRunningMinute))), 2) & "' " & Microsoft.VisualBasic.Right(("0" & Trim(Str(WindowsRunningSecond))), 2) & """"
 
         Dim MaxI As Integer
         MaxI = Len(WindowsRunningString)
@@ -245,6 +245,9 @@ Partial Public Class FormMain
         e.Graphics.FillRectangle(bg, e.Bounds)
         'タブの文字を描く
         e.Graphics.DrawString(tp.Text, e.Font, br, e.Bounds, sf)
+        br.Dispose()
+        bg.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub TimerExplorer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerExplorer.Tick
@@ -486,8 +489,8 @@ Partial Public Class FormMain
         '時間表記をシリアル値に変換
         WindowsNowTimeSerial = FuncHHMMSStoSerial(ThisMethodName, WindowsNowTimeString, "HH:MM:SS")
 
-        '起動時間を引く
-        WindowsPowerOnTimeSerial = WindowsNowTimeSerial - WindowsTickSerial
+        '起動時間を引く (whole days of uptime are dropped first)
+        WindowsPowerOnTimeSerial = WindowsNowTimeSerial - WindowsTickSerial Mod CLng(60 * 60 * 24)
 
         ' Works out the clock time the PC started by wrapping through midnight. For example, at
         ' 01:00:00 (3600) with 7200 s of uptime, -3600 + 86400 = 82800, which is 23:00:00.
@@ -497,7 +500,7 @@ Partial Public Class FormMain
             WindowsPowerOnTimeSerial = WindowsPowerOnTimeSerial + CLng(60 * 60 * 24)
         End If
 
-        'マイナスがあればプラスに、、１日以上足すとおかしくなるかも。
+        'マイナスがあればプラスに
         WindowsPowerOnTimeSerial = WindowsPowerOnTimeSerial Mod CLng(60 * 60 * 24)
 
         'マイナスがあればプラスに直して、シリアルばちから時間表記に変換

@@ -12,8 +12,15 @@ Public Class AlarmTests
         SetAlarm("00", Format(Today, "yyyy/MM/dd") & " 23:59:59")
         SetAlarm("01", Format(Today.AddDays(1), "yyyy/MM/dd") & " 00:00:01")
         SetAlarm("02", Format(Now.AddMinutes(-1), "yyyy/MM/dd HH:mm:ss"))
-        Using New DialogAnswer()
+        ' 23 more in bank 2 make 26, one past the limit of 25.
+        For Bangou = 0 To 22
+            AsToyBox.My.Settings("ButtonPath2" & Format(Bangou, "00")) = "InternalCommand"
+            AsToyBox.My.Settings("ButtonFile2" & Format(Bangou, "00")) = "DateTimeAlarm"
+            AsToyBox.My.Settings("ButtonParameter2" & Format(Bangou, "00")) = Format(Today.AddDays(3), "yyyy/MM/dd") & " 10:00:00"
+        Next
+        Using Answer As New DialogAnswer()
             Dim Form = StartFormMain()
+            Assert.Contains("アラームの設定数が 25件を超えました。" & vbCrLf & vbCrLf & "    Button222 のアラームは無視して継続します。", Answer.Messages)
 
             Assert.Equal(Color.Orchid, Form.Button00.BackColor)
             Assert.Equal(Color.Pink, Form.Button01.BackColor)

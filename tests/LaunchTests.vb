@@ -4,12 +4,16 @@ Public Class LaunchTests
     <Fact>
     Public Sub ClickStartsTheButtonsProgramAndAMissingFileIsReported()
         WriteScript("tool.sh", "echo ""$*"" > """ & Folder & "/out.txt""")
+        WriteScript("tool.lnk", "echo ""$*"" > """ & Folder & "/lnk.txt""")
         With AsToyBox.My.Settings
             .ButtonPath100 = Folder
             .ButtonFile100 = "tool.sh"
             .ButtonParameter100 = "hello"
             .ButtonPath101 = Folder
             .ButtonFile101 = "missing.sh"
+            .ButtonPath102 = Folder
+            .ButtonFile102 = "tool.lnk"
+            .ButtonParameter102 = "hello"
         End With
         Using Answer As New DialogAnswer()
             Dim Form = StartFormMain()
@@ -20,6 +24,11 @@ Public Class LaunchTests
 
             Form.Button01.PerformClick()
             Assert.Contains(Answer.Messages, Function(m) m.StartsWith("指定されたファイルが見つかりません。") AndAlso m.Contains("missing.sh"))
+
+            ' A shortcut gets the parameter as its argument.
+            Form.Button02.PerformClick()
+            WaitUntil(Function() File.Exists(Path.Combine(Folder, "lnk.txt")))
+            Assert.Equal("hello" & vbLf, File.ReadAllText(Path.Combine(Folder, "lnk.txt")))
         End Using
     End Sub
 

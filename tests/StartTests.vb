@@ -11,6 +11,7 @@ Public Class StartTests
             .ButtonText100 = "Tool"
             .ButtonPath101 = Folder
             .ButtonFile101 = "note.txt"
+            .ButtonParameter101 = "50#off"
         End With
         ModuleInitialize.ShowMode = False
         Using New DialogAnswer()
@@ -25,6 +26,8 @@ Public Class StartTests
             Assert.False(Form.Button02.Enabled)
             Assert.Equal(Color.LightGray, Form.Button02.BackColor)
             Assert.Equal("tool.sh" & vbCrLf, Form.ToolTip.GetToolTip(Form.Button00))
+            ' A lone # is no #folder# marker and stays as it is.
+            Assert.Equal("note.txt" & vbCrLf & "50#off", Form.ToolTip.GetToolTip(Form.Button01))
             Assert.Equal(String.Join(" ", Environment.GetCommandLineArgs().Skip(1)) & " ", ModuleInitialize.CommandLineArgumentAll)
             ' Started without /Show and not after a ReStart, it hides to the tray.
             Application.DoEvents()

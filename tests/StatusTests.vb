@@ -19,6 +19,7 @@ Public Class StatusTests
             .ExiBank1 = "1" : .ExiBangou1 = "04" : .ExiPath1 = Folder : .ExiFile1 = "gone.txt"
             .ExiColorNo1 = "Green" : .ExiTextNo1 = "Gone"
             .ButtonPath105 = Folder : .ButtonFile105 = "idle.sh" : .ButtonText105 = "$DefaultPrinterName$"
+            .ButtonPath106 = Folder : .ButtonFile106 = "missing.sh" : .ButtonParameter106 = Path.Combine(Folder, "my notes.txt")
         End With
         Using Running = Process.Start(Sleeper, "30"), Answer As New DialogAnswer()
             Dim Form = StartFormMain()
@@ -35,6 +36,10 @@ Public Class StatusTests
             Assert.Equal(New Drawing.Printing.PrintDocument().PrinterSettings.PrinterName, Form.Button05.Text)
             Assert.Equal(Color.GreenYellow, Form.Button05.BackColor)
             Assert.NotEqual("", Form.TextBoxPasoconKidouJikan.Text)
+            ' A parameter file whose path holds a space is found.
+            File.WriteAllText(Path.Combine(Folder, "my notes.txt"), "")
+            Form.ProcessCheck("test", "1", "06")
+            Assert.True(CBool(GetType(FormMain).GetField("ParameterExists", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Form)))
             Running.Kill()
         End Using
     End Sub
