@@ -39,7 +39,7 @@ Module ModuleLogDebugOut
         ' **  処理の開始
         ' **************************************
         If DebugOutFlag Or LogDebugOutFlag Then
-            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.GetCultureInfo("en-US"))
             ' The file name is fixed on the first write, and later calls append to the same file.
             If DebugOutFileName = "" Then
                 DebugOutFileName = ProgramTitle + " " + Format(Now, "yyyy_MM_dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH_mm_ss") + " DebugOut.txt"

@@ -35,7 +35,7 @@ Module ModuleLogOut
         ' **  処理の開始
         ' **************************************
         If LogOutFlag Then
-            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.GetCultureInfo("en-US"))
             ' The file name is fixed on the first write, and later calls append to it.
             If LogOutFileName = "" Then
                 LogOutFileName = ProgramTitle + " " + Format(Now, "yyyy_MM_dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH_mm_ss") + " LogOut.txt"
