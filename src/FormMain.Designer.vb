@@ -269,7 +269,7 @@ Partial Class FormMain
         Me.Button11.Location = New System.Drawing.Point(74, 132)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(54, 54)
-        Me.Button11.TabIndex = TabControlHeightMax
+        Me.Button11.TabIndex = 45
         Me.Button11.Text = "11"
         Me.Button11.UseVisualStyleBackColor = False
         '
@@ -453,7 +453,7 @@ Partial Class FormMain
         '
         Me.ComboBoxInterval.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ComboBoxInterval.FormattingEnabled = True
-        Me.ComboBoxInterval.Location = New System.Drawing.Point(62, FormWidthMax)
+        Me.ComboBoxInterval.Location = New System.Drawing.Point(62, 392)
         Me.ComboBoxInterval.Name = "ComboBoxInterval"
         Me.ComboBoxInterval.Size = New System.Drawing.Size(44, 20)
         Me.ComboBoxInterval.TabIndex = 64
@@ -461,7 +461,7 @@ Partial Class FormMain
         'TextBoxInterval
         '
         Me.TextBoxInterval.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.TextBoxInterval.Location = New System.Drawing.Point(62, FormWidthMax)
+        Me.TextBoxInterval.Location = New System.Drawing.Point(62, 392)
         Me.TextBoxInterval.Multiline = True
         Me.TextBoxInterval.Name = "TextBoxInterval"
         Me.TextBoxInterval.ReadOnly = True

@@ -83,10 +83,8 @@ Partial Public Class FormMain
                 Dim DriveOffForeColor As String = ""
                 Dim DriveOffBackColor As String = ""
 
-                ' TabControlHeightMin is 25, so this loop runs over indexes 0 to 25, which is the
-                ' letters A to Z. TextBoxDriveArray must hold at least 26 boxes, and changing that
-                ' constant changes how many drives are checked.
-                For DriveNumber = 0 To TabControlHeightMin
+                ' Indexes 0 to 25 are the letters A to Z, one for each box in TextBoxDriveArray.
+                For DriveNumber = 0 To DriveLetterLength - 1
                     'AからZ番目なのか、0から25番目なのか、Letter（文字）をNumber（数字）に変換
                     DriveLetter = Chr(DriveNumber + 64 + 1)
                     'Letterが示すドライブの物理的存在の有無確認

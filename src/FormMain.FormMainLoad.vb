@@ -20,7 +20,7 @@ Partial Public Class FormMain
         AlarmBank = -1
         ReDim DateTimeArrayButton(DateTimeArrayMax)
         ReDim DateTimeArraySetting(DateTimeArrayMax)
-        DateTimeArrayMax = TabControlHeightMin
+        DateTimeArrayMax = 25
         DateTimeArrayCount = 0
         For ButtonLoop1 As Integer = 100 To ArrayMax Step 100
             ' Str gives a leading space, hence Trim. Only the first digit is kept, so 300 gives
