@@ -623,7 +623,6 @@ Partial Public Class FormMain
                 DialogAnswer = MsgBox( _
                                       DialogMessage _
                                     , MsgBoxStyle.Exclamation _
-                                    Or MsgBoxStyle.Critical _
                                     Or MsgBoxStyle.OkCancel _
                                     Or MsgBoxStyle.DefaultButton2 _
                                     , DialogTitle)
@@ -668,7 +667,6 @@ Partial Public Class FormMain
                     DialogAnswer = MsgBox( _
                                           DialogMessage _
                                         , MsgBoxStyle.Exclamation _
-                                        Or MsgBoxStyle.Critical _
                                         Or MsgBoxStyle.OkCancel _
                                         Or MsgBoxStyle.DefaultButton2 _
                                         , DialogTitle)

@@ -83,7 +83,7 @@ Module FunctionSpecialDirectryChange
                     Else
                         ' Cancel ends the whole application via End. No turns off later dialogs,
                         ' and any other answer just continues.
-                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, DialogTitle)
+                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, DialogTitle)
                         Select Case DialogAnswer
                             Case MsgBoxResult.Cancel
                                 End
@@ -122,7 +122,7 @@ Module FunctionSpecialDirectryChange
                     If ErrorsContinueFlag = True Then
 
                     Else
-                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, DialogTitle)
+                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, DialogTitle)
                         Select Case DialogAnswer
                             Case MsgBoxResult.Cancel
                                 End
@@ -160,7 +160,7 @@ Module FunctionSpecialDirectryChange
                     If ErrorsContinueFlag = True Then
 
                     Else
-                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, DialogTitle)
+                        DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, DialogTitle)
                         Select Case DialogAnswer
                             Case MsgBoxResult.Cancel
                                 End

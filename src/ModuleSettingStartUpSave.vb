@@ -23,9 +23,8 @@ Module ModuleSettingStartUpSave
                             vbCrLf &
                             "    設定名  " & SettingName & vbCrLf &
                             "    設定値  " & SettingValue & vbCrLf
-            ' 1 Or 2 = 3 gives the Yes/No/Cancel button set, and vbDefaultButton3 makes Cancel the
-            ' default.
-            DialogAnswer = MsgBox(DialogMessage, vbOKCancel Or vbAbortRetryIgnore Or vbQuestion Or vbDefaultButton3, DialogTitle)
+            ' vbDefaultButton3 makes Cancel the default.
+            DialogAnswer = MsgBox(DialogMessage, vbYesNoCancel Or vbQuestion Or vbDefaultButton3, DialogTitle)
             Select Case DialogAnswer
                 ' Yes saves and No returns without saving. Any other answer ends the program.
                 Case Windows.Forms.DialogResult.Yes
