@@ -90,31 +90,32 @@ Public Class FormButtonDataUpdate
 
         If DateTimeAlarmFlag = True Then
             ' Only when the caller set DateTimeAlarmFlag. The parameter read and rewritten here is
-            ' the one under AlarmBb1, which need not be the bank and number shown in this dialog.
-            If InStr(My.Settings.Item("ButtonParameter" & AlarmBb1), "+1d") <> 0 Then
+            ' the one under AlarmButtonNumber, which need not be the bank and number shown in this
+            ' dialog.
+            If InStr(My.Settings.Item("ButtonParameter" & AlarmButtonNumber), "+1d") <> 0 Then
                 ' w=10:20、h=23 放置時の翌日指定
                 LogDebugOutFlag = True
                 Dim DateTmp As DateTime = DateTime.Today
                 Dim AlarmParameter As String = Format$(DateTmp.AddDays(1), "yyyy/MM/dd")
-                Dim AlarmParameterTmp As String = My.Settings.Item("ButtonParameter" & AlarmBb1)
+                Dim AlarmParameterTmp As String = My.Settings.Item("ButtonParameter" & AlarmButtonNumber)
                 ' Overwrites characters 1-10 (the yyyy/MM/dd part) with tomorrow's date. The Mid
                 ' statement never lengthens a string, so a stored value shorter than 10 characters
                 ' gets only a partial date.
                 Mid(AlarmParameterTmp, 1, 10) = AlarmParameter
 
-                If InStr(My.Settings.Item("ButtonParameter" & AlarmBb1), "w=") <> 0 Or _
-                    InStr(My.Settings.Item("ButtonParameter" & AlarmBb1), "h=") <> 0 Then
+                If InStr(My.Settings.Item("ButtonParameter" & AlarmButtonNumber), "w=") <> 0 Or _
+                    InStr(My.Settings.Item("ButtonParameter" & AlarmButtonNumber), "h=") <> 0 Then
                     ' The next day of Sun-Thu is Mon-Fri, so those days take the time after "w=";
                     ' Fri and Sat take the time after "h=".
                     Select Case DayOfWeek
                         Case "Sun", "Mon", "Tue", "Wed", "Thu"
-                            If InStr(My.Settings.Item("ButtonParameter" & AlarmBb1), "w=") <> 0 Then
+                            If InStr(My.Settings.Item("ButtonParameter" & AlarmButtonNumber), "w=") <> 0 Then
                                 ' Copies the 5 characters after "w=" into the HH:mm slot at
                                 ' positions 12-16. For example, "w=07:30" gives "07:30".
                                 Mid(AlarmParameterTmp, 12, 5) = Mid(AlarmParameterTmp, InStr(AlarmParameterTmp, "w=") + 2, 5)
                             End If
                         Case Else
-                            If InStr(My.Settings.Item("ButtonParameter" & AlarmBb1), "h=") <> 0 Then
+                            If InStr(My.Settings.Item("ButtonParameter" & AlarmButtonNumber), "h=") <> 0 Then
                                 Mid(AlarmParameterTmp, 12, 5) = Mid(AlarmParameterTmp, InStr(AlarmParameterTmp, "h=") + 2, 5)
                             End If
                     End Select
@@ -122,7 +123,7 @@ Public Class FormButtonDataUpdate
 
                 ' Saved here already, so the shifted alarm persists even if the dialog is then
                 ' cancelled.
-                My.Settings.Item("ButtonParameter" & AlarmBb1) = AlarmParameterTmp
+                My.Settings.Item("ButtonParameter" & AlarmButtonNumber) = AlarmParameterTmp
                 My.Settings.Save()
                 TextBoxParameter.Text = AlarmParameterTmp
                 LogDebugOutFlag = False
@@ -259,15 +260,15 @@ Public Class FormButtonDataUpdate
     ''' the caption to the Auto text, and that option's Click then appends to it.
     ''' </summary>
     Private Sub RadioButtonAuto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonAuto.CheckedChanged
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = RadioButtonAuto.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonClear.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = ""
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     ''' <summary>
@@ -275,43 +276,43 @@ Public Class FormButtonDataUpdate
     ''' text again.
     ''' </summary>
     Private Sub RadioButtonSpace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonSpace.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & " "
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonName.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & RadioButtonName.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonMdd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonMdd1.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & RadioButtonMdd1.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonMdd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonMdd2.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & RadioButtonMdd2.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonHmm1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHmm1.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & RadioButtonHmm1.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub RadioButtonHmm2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHmm2.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         TextBoxText.Text = TextBoxText.Text & RadioButtonHmm2.Text
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub TextBoxParameter_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxParameter.LostFocus
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         ' w=10:20、h=23 放置時の翌日指定の一部
         If Len(TextBoxParameter.Text) = 19 Then
             If Mid(TextBoxParameter.Text, 6, 1) = "0" Then
@@ -328,11 +329,11 @@ Public Class FormButtonDataUpdate
                 RadioButtonAuto.Text = Microsoft.VisualBasic.Left(TextBoxText.Text, InStr(TextBoxText.Text, " ")) & RadioButtonMdd2.Text & " " & RadioButtonHmm2.Text
             End If
         End If
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub Button1M_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1M.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         If CheckBoxParameter.Checked = True Then
             ' While the checkbox is checked, its own text is read and rewritten; TextBoxParameter
             ' is left untouched until the box is toggled.
@@ -363,11 +364,11 @@ Public Class FormButtonDataUpdate
         Else
             TextBoxParameter.Text = DateYyyy.ToString & "/" & Microsoft.VisualBasic.Right((DateMm + 100).ToString, 2) & "/" & Microsoft.VisualBasic.Right((DateDd + 100).ToString, 2) & " " & TimeHhMmSs
         End If
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub Button1d_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1d.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         If CheckBoxParameter.Checked = True Then
             DateYyyy = Val(Microsoft.VisualBasic.Left(CheckBoxParameter.Text, 4))
             DateMm = Val(Mid$(CheckBoxParameter.Text, 6, 2))
@@ -421,11 +422,11 @@ Public Class FormButtonDataUpdate
             TextBoxParameter.Text = DateYyyy.ToString & "/" & Microsoft.VisualBasic.Right((DateMm + 100).ToString, 2) & "/" & Microsoft.VisualBasic.Right((DateDd + 100).ToString, 2) & " " & TimeHhMmSs
         End If
 
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub Button1H_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1H.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         Dim TimeHh As Integer = 0
         If CheckBoxParameter.Checked = True Then
             TimeHh = Val(Mid$(CheckBoxParameter.Text, 12, 2)) + 1
@@ -443,11 +444,11 @@ Public Class FormButtonDataUpdate
             End If
             Mid$(TextBoxParameter.Text, 12, 2) = Microsoft.VisualBasic.Right("0" & Trim(Str(TimeHh)), 2)
         End If
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub Button10m_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10m.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         Dim TimeMm As Integer = 0
         If CheckBoxParameter.Checked = True Then
             TimeMm = Val(Mid$(CheckBoxParameter.Text, 15, 2)) + 10
@@ -463,12 +464,12 @@ Public Class FormButtonDataUpdate
             End If
             Mid$(TextBoxParameter.Text, 15, 2) = Microsoft.VisualBasic.Right("0" & Trim(Str(TimeMm)), 2)
         End If
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
 
     End Sub
 
     Private Sub Button1Min_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1Min.Click
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
         Dim TimeMm As Integer = 0
         If CheckBoxParameter.Checked = True Then
             ' 59 wraps to 00 without carrying into the hour.
@@ -484,7 +485,7 @@ Public Class FormButtonDataUpdate
             End If
             Mid$(TextBoxParameter.Text, 15, 2) = Microsoft.VisualBasic.Right("0" & Trim(Str(TimeMm)), 2)
         End If
-        Call ButtonReturnActive(ThisWindowHeader)
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     ''' <summary>
@@ -492,40 +493,40 @@ Public Class FormButtonDataUpdate
     ''' field arms the save.
     ''' </summary>
     Private Sub TextBoxPath_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxPath.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub TextBoxFile_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxFile.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub TextBoxText_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxText.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
 
     Private Sub TextBoxImage_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxImage.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub TextBoxParameter_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxParameter.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
 
     Private Sub TextBoxColorOn_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxColorOn.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     Private Sub TextBoxColorOff_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxColorOff.Leave
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
-        Call ButtonReturnActive(ThisWindowHeader)
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Call ButtonReturnActive(ThisMethodName)
     End Sub
 
     ''' <summary>
@@ -533,7 +534,7 @@ Public Class FormButtonDataUpdate
     ''' enables it.
     ''' </summary>
     Private Sub ButtonReturnActive(ByVal CallModule As String)
-        Dim ThisWindowHeader As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
+        Dim ThisMethodName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
 
         ButtonReStart.Enabled = True
         ButtonReStart.BackColor = Color.Yellow

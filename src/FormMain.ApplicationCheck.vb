@@ -305,11 +305,11 @@ Partial Public Class FormMain
             ' gives the same result as comparing the times. A setting written in any other layout
             ' would not compare correctly.
             If DateTimeArraySetting(DateTimeArrayCount) <= Format(Now, "yyyy/MM/dd HH:mm:ss") Then
-                Dim VarDateTimeArray As Object
-                VarDateTimeArray = My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2))
+                Dim DateTimeButtonFile As Object
+                DateTimeButtonFile = My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2))
                 ' Only the first due alarm in the array is handled on each pass, because of the
                 ' Exit For below. Later due entries wait for the next timer tick.
-                If VarDateTimeArray = "DateTimeAlarm" Then
+                If DateTimeButtonFile = "DateTimeAlarm" Then
                     AlarmFlag = True
                     If Bank = DateTimeBank Then
                         LogOut(ThisModuleName, ThisModuleName & "  Line 1633 , " & FuncCurrentLineNumberGet(1632) & "  Bank = " & Bank & "  sBank = " & DateTimeBank & vbNewLine)
@@ -324,9 +324,9 @@ Partial Public Class FormMain
                             AlarmBank = Val(DateTimeBank)
                         End If
                     End If
-                    AlarmBb1 = DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
+                    AlarmButtonNumber = DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
                     Exit For
-                ElseIf VarDateTimeArray >= "DateTimeRunOn0" AndAlso VarDateTimeArray <= "DateTimeRunOn9" Then
+                ElseIf DateTimeButtonFile >= "DateTimeRunOn0" AndAlso DateTimeButtonFile <= "DateTimeRunOn9" Then
                     RunBangou = Microsoft.VisualBasic.Right(CStr(My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2))), 1)
                     RunPathName = FuncEnvironmentVariableChange(ThisModuleName, CStr(My.Settings.Item("RunPath" & RunBangou)), "")
                     RunFileName = CStr(My.Settings.Item("RunFile" & RunBangou))
@@ -380,7 +380,7 @@ Partial Public Class FormMain
                         ' below.
                         My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)) = "DateTimeRunOff" & RunBangou
                     End If
-                ElseIf Not (VarDateTimeArray >= "DateTimeRunOff0" AndAlso VarDateTimeArray <= "DateTimeRunOff9") Then
+                ElseIf Not (DateTimeButtonFile >= "DateTimeRunOff0" AndAlso DateTimeButtonFile <= "DateTimeRunOff9") Then
                     DateTimeBangou2 = Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
                     DialogMessage = "ButtonFile" & DateTimeBank & DateTimeBangou2 & " の定義内容" & vbNewLine & vbNewLine &
                         "    '" & My.Settings.Item("ButtonFile" & DateTimeBank & DateTimeBangou2) & "'" & vbNewLine &

@@ -120,7 +120,7 @@ Partial Public Class FormMain
         Dim FirstParameter, SecondParameter As Integer
         Dim tmpParameter As String
         Dim EndParameter As String
-        Dim ConvertASCIINumber As String
+        Dim SpecialDirectryName As String
 
         For ArrayNumber = 100 To ArrayMax Step 100
 
@@ -133,7 +133,7 @@ Partial Public Class FormMain
                 If InStr(ExeParameter, "#") = 0 Then
                 Else
                     '特殊ディレクトリがある場合
-                    ConvertASCIINumber = ""
+                    SpecialDirectryName = ""
                     EndParameter = ""
                     FirstParameter = 0
                     SecondParameter = 0
@@ -151,15 +151,15 @@ Partial Public Class FormMain
 
                         ' For "/d #MyDocuments#\x", FirstParameter is 4 and SecondParameter is 16.
                         ' That gives Start "/d ", token "MyDocuments" and End "\x".
-                        ConvertASCIINumber = Mid(ExeParameter, FirstParameter + 1, SecondParameter - FirstParameter - 1)
+                        SpecialDirectryName = Mid(ExeParameter, FirstParameter + 1, SecondParameter - FirstParameter - 1)
 
                         EndParameter = Strings.Right(ExeParameter, Len(ExeParameter) - SecondParameter)
 
-                        tmpParameter = FuncSpecialDirectryConvert(ModuleName, ConvertASCIINumber)
+                        tmpParameter = FuncSpecialDirectryConvert(ModuleName, SpecialDirectryName)
 
                         ' When the ComputerName token converts to a value equal to ComputerName
                         ' apart from case, ComputerName's own casing is kept.
-                        If LCase(ConvertASCIINumber) = LCase("ComputerName") And LCase(ComputerName) = LCase(tmpParameter) Then
+                        If LCase(SpecialDirectryName) = LCase("ComputerName") And LCase(ComputerName) = LCase(tmpParameter) Then
                             tmpParameter = ComputerName
                         End If
 

@@ -143,13 +143,13 @@ Partial Public Class FormMain
         ' shows as 2' 06". When every part is zero, no character stops the loop and the full
         ' string stays.
         For i = 1 To MaxI
-            Dim LastDay As String
-            LastDay = Mid(WindowsRunningString, i, 1)
-            If LastDay <> "0" _
-            AndAlso LastDay <> " " _
-            AndAlso LastDay <> "ﾟ" _
-            AndAlso LastDay <> "'" _
-            AndAlso LastDay <> """" _
+            Dim CurrentChar As String
+            CurrentChar = Mid(WindowsRunningString, i, 1)
+            If CurrentChar <> "0" _
+            AndAlso CurrentChar <> " " _
+            AndAlso CurrentChar <> "ﾟ" _
+            AndAlso CurrentChar <> "'" _
+            AndAlso CurrentChar <> """" _
             Then
                 ' Keeps the text from position i onward, so the digit that stopped the loop is the
                 ' first character.

@@ -25,7 +25,7 @@ Module FunctionTodayFileNameGet
 
 
         Dim QueryFiles As IEnumerable(Of FileInfo)                                  ' Enumerable コレクション　時間がかかった時も表示可能？
-        Dim DateString As Integer
+        Dim DayOffset As Integer
         Dim FileDate As Date
         Dim MatchDate As String
 
@@ -74,9 +74,9 @@ Module FunctionTodayFileNameGet
                     ' Mid takes the last '-' and the one character after it, so "-1" gives -1 and
                     ' offsets run from 0 to -9; "-12" is read as -1. With no '-', InStrRev gives
                     ' 0, Mid throws, and the Catch below logs it.
-                    DateString = Val(Mid(FileNameTemp, InStrRev(FileNameTemp, "-"), 2))
+                    DayOffset = Val(Mid(FileNameTemp, InStrRev(FileNameTemp, "-"), 2))
                     FileDate = DateTime.Today
-                    MatchDate = Format(FileDate.AddDays(DateString), "yyyy_MM_dd")
+                    MatchDate = Format(FileDate.AddDays(DayOffset), "yyyy_MM_dd")
                     LogOut(ThisMedhodName, "       MatchDate = " & MatchDate)
 
                     For Each File As FileInfo In QueryFiles

@@ -188,7 +188,7 @@ Module ModuleEnvironmentVariableGet
                 If Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.UCase(strEnvironmentName)) = Microsoft.VisualBasic.UCase("Path") Or
                      Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.UCase(strEnvironmentName)) = Microsoft.VisualBasic.UCase("PATHEXT") Or
                      Microsoft.VisualBasic.Trim(Microsoft.VisualBasic.UCase(strEnvironmentName)) = Microsoft.VisualBasic.UCase("PSModulePath") Then
-                    Dim Teisuuwoatukauhennsuu As String = strEnvironmentValue
+                    Dim RemainingValue As String = strEnvironmentValue
                     Dim FolderNameDummy As String = ""
                     Dim ExistsFlag As String = ""
 
@@ -197,7 +197,7 @@ Module ModuleEnvironmentVariableGet
                     ' semicolon in the output, while FolderNameDummy drops it for the existence
                     ' check. For "C:\A;C:\B;C:\C" the first line shows "C:\A;", C:\A is checked,
                     ' and "C:\B;C:\C" is left over.
-                    strEnvironmentValue = Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))
+                    strEnvironmentValue = Left(RemainingValue, InStr(2, RemainingValue, ";"))
                     ' With no semicolon, InStr returns 0, so strEnvironmentValue is empty and Max
                     ' keeps the length at 0 instead of -1. The Right call below then keeps the
                     ' whole value as the single last entry, and the flag set above stays.
@@ -218,12 +218,12 @@ Module ModuleEnvironmentVariableGet
 
                     End If
 
-                    Teisuuwoatukauhennsuu = Microsoft.VisualBasic.Right(Teisuuwoatukauhennsuu, Len(Teisuuwoatukauhennsuu) - InStr(2, Teisuuwoatukauhennsuu, ";"))
+                    RemainingValue = Microsoft.VisualBasic.Right(RemainingValue, Len(RemainingValue) - InStr(2, RemainingValue, ";"))
                     ' Each middle entry is checked without its semicolon but shown with it, on its
                     ' own line after 80 spaces and its flag. An empty entry is a lone ";".
-                    Do While (InStr(Teisuuwoatukauhennsuu, ";") <> 0)
+                    Do While (InStr(RemainingValue, ";") <> 0)
 
-                        FolderNameDummy = Left(Teisuuwoatukauhennsuu, InStr(Teisuuwoatukauhennsuu, ";"))
+                        FolderNameDummy = Left(RemainingValue, InStr(RemainingValue, ";"))
                         FolderNameDummy = Microsoft.VisualBasic.Left(FolderNameDummy, Microsoft.VisualBasic.Len(FolderNameDummy) - 1)
 
                         If PathExtensionFlag Then
@@ -238,17 +238,17 @@ Module ModuleEnvironmentVariableGet
 
                         strEnvironmentValue = strEnvironmentValue & vbNewLine &
                                                        Space(80) & ExistsFlag &
-                                                       "  " & Left(Teisuuwoatukauhennsuu, InStr(Teisuuwoatukauhennsuu, ";"))
-                        Teisuuwoatukauhennsuu = Right(Teisuuwoatukauhennsuu, Len(Teisuuwoatukauhennsuu) - InStr(Teisuuwoatukauhennsuu, ";"))
+                                                       "  " & Left(RemainingValue, InStr(RemainingValue, ";"))
+                        RemainingValue = Right(RemainingValue, Len(RemainingValue) - InStr(RemainingValue, ";"))
 
                     Loop
-                    FolderNameDummy = Left(Teisuuwoatukauhennsuu, InStr(2, Teisuuwoatukauhennsuu, ";"))
+                    FolderNameDummy = Left(RemainingValue, InStr(2, RemainingValue, ";"))
                     ' The last entry has no trailing semicolon, so the whole remainder is checked
                     ' and shown.
                     If PathExtensionFlag Then
                         ExistsFlag = "-"
                     Else
-                        If Directory.Exists(Teisuuwoatukauhennsuu) Or File.Exists(Teisuuwoatukauhennsuu) Then
+                        If Directory.Exists(RemainingValue) Or File.Exists(RemainingValue) Then
                             ExistsFlag = "O"
                         Else
                             ExistsFlag = "X"
@@ -256,7 +256,7 @@ Module ModuleEnvironmentVariableGet
                     End If
                     strEnvironmentValue = strEnvironmentValue & vbNewLine &
                                                        Space(80) & ExistsFlag &
-                                                       "  " & Teisuuwoatukauhennsuu
+                                                       "  " & RemainingValue
 
                 End If
 

@@ -56,7 +56,7 @@ Module ModuleInitialize
 
     Public ExcelInstallFlag As Boolean = False
     Public DateTimeAlarmFlag As Boolean = False
-    Public AlarmBb1 As String = ""
+    Public AlarmButtonNumber As String = ""
 
     Public FuncLatestFileNameGetErrorFlag As Boolean = False
     Public FuncTodayFileNameGetErrorFlag As Boolean = False
