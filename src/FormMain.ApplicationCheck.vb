@@ -26,7 +26,7 @@ Partial Public Class FormMain
             For index = 0 To ButtonArray.Length - 1
                 ' This gives a two-digit button number: index 7 becomes "07". The number is unique
                 ' only for indexes 0 to 99, because 100 would wrap to "00" again.
-                Bangou = Microsoft.VisualBasic.Right(Str(CInt(100 + index)), 2)
+                Bangou = Microsoft.VisualBasic.Right(Str(100 + index), 2)
                 CheckRunbangou = ""
                 CheckRunPath = ""
                 CheckRunFile = ""
@@ -306,7 +306,7 @@ Partial Public Class FormMain
             ' would not compare correctly.
             If DateTimeArraySetting(DateTimeArrayCount) <= Format(Now, "yyyy/MM/dd HH:mm:ss") Then
                 Dim DateTimeButtonFile As Object
-                DateTimeButtonFile = My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2))
+                DateTimeButtonFile = My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2))
                 ' Only the first due alarm in the array is handled on each pass, because of the
                 ' Exit For below. Later due entries wait for the next timer tick.
                 If DateTimeButtonFile = "DateTimeAlarm" Then
@@ -324,10 +324,10 @@ Partial Public Class FormMain
                             AlarmBank = Val(DateTimeBank)
                         End If
                     End If
-                    AlarmButtonNumber = DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
+                    AlarmButtonNumber = DateTimeBank & Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2)
                     Exit For
                 ElseIf DateTimeButtonFile >= "DateTimeRunOn0" AndAlso DateTimeButtonFile <= "DateTimeRunOn9" Then
-                    RunBangou = Microsoft.VisualBasic.Right(CStr(My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2))), 1)
+                    RunBangou = Microsoft.VisualBasic.Right(CStr(My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2))), 1)
                     RunPathName = FuncEnvironmentVariableChange(ThisModuleName, CStr(My.Settings.Item("RunPath" & RunBangou)), "")
                     RunFileName = CStr(My.Settings.Item("RunFile" & RunBangou))
                     RunParameter = CStr(My.Settings.Item("RunParameter" & RunBangou))
@@ -336,7 +336,7 @@ Partial Public Class FormMain
 
                     'Button設定での一時値での使用
                     Dim RunButtonChange As String
-                    RunButtonChange = DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
+                    RunButtonChange = DateTimeBank & Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2)
                     ' A "+1d" parameter makes the run repeat daily. The first 10 characters are
                     ' overwritten with tomorrow's date. Characters 12 to 16 (the HH:mm part) are
                     ' overwritten with the five characters after "w=" on Sun to Thu, or after "h="
@@ -344,8 +344,7 @@ Partial Public Class FormMain
                     ' "yyyy/MM/dd HH:mm".
                     If InStr(CStr(My.Settings.Item("ButtonParameter" & RunButtonChange)), "+1d") <> 0 Then
                         LogDebugOutFlag = True
-                        Dim LargeToday As Date = Date.Today
-                        Dim NextDay As String = Format(LargeToday.AddDays(1), "yyyy/MM/dd")
+                        Dim NextDay As String = Format(Date.Today.AddDays(1), "yyyy/MM/dd")
                         Dim LP As String = CStr(My.Settings.Item("ButtonParameter" & RunButtonChange))
                         ' The Mid statement replaces characters in place and never changes the
                         ' length of LP, so a parameter shorter than 16 characters keeps its old
@@ -378,10 +377,10 @@ Partial Public Class FormMain
                         ' A run without "+1d" is switched to "DateTimeRunOff" plus the same digit,
                         ' so it fires only once. Off entries are skipped silently by the branch
                         ' below.
-                        My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)) = "DateTimeRunOff" & RunBangou
+                        My.Settings.Item("ButtonFile" & DateTimeBank & Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2)) = "DateTimeRunOff" & RunBangou
                     End If
                 ElseIf Not (DateTimeButtonFile >= "DateTimeRunOff0" AndAlso DateTimeButtonFile <= "DateTimeRunOff9") Then
-                    DateTimeBangou2 = Microsoft.VisualBasic.Right(Str(CInt(100 + DateTimeBangou)), 2)
+                    DateTimeBangou2 = Microsoft.VisualBasic.Right(Str(100 + DateTimeBangou), 2)
                     DialogMessage = "ButtonFile" & DateTimeBank & DateTimeBangou2 & " の定義内容" & vbNewLine & vbNewLine &
                         "    '" & My.Settings.Item("ButtonFile" & DateTimeBank & DateTimeBangou2) & "'" & vbNewLine &
                         vbNewLine &

@@ -17,9 +17,6 @@ Partial Public Class FormMain
     Private Const FormWidthMin As Integer = 334
     Private Const FormWidthMax As Integer = 392
 
-#Region "swg_GeneratedControlDeclaration"
-#End Region
-
     Private Sub NotifyIcon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.Click
         Dim ThisMethodName As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
 
@@ -127,9 +124,9 @@ Partial Public Class FormMain
 
         i = 0
         ' Clearing the sign bit keeps the count non-negative after TickCount wraps negative. The /
-        ' gives a Double and CInt rounds it to the nearest second, so 3,725,600 ms becomes 3726 s,
-        ' not 3725.
-        WindowsTickTime = CInt(Environment.TickCount And Integer.MaxValue) / 1000
+        ' gives a Double and the Integer rounds it to the nearest second, so 3,725,600 ms becomes
+        ' 3726 s, not 3725.
+        WindowsTickTime = (Environment.TickCount And Integer.MaxValue) / 1000
         WindowsRunningHour = Int(WindowsTickTime / 3600)
         WindowsRunningMinute = Int((WindowsTickTime - WindowsRunningHour * 3600) / 60) ' 残りを秒から分に…
         WindowsRunningSecond = WindowsTickTime - WindowsRunningHour * 3600 - WindowsRunningMinute * 60     ' 残りを分から秒へ
@@ -193,19 +190,19 @@ Partial Public Class FormMain
                     ' Only pages 1 to 8 have built-in selected colours: green-yellow for 1 to 4
                     ' and yellow for 5 to 8.
                     Select Case TabPageIndex
-                        Case CStr(1) _
-                             , CStr(2) _
-                             , CStr(3) _
-                             , CStr(4)
+                        Case "1" _
+                             , "2" _
+                             , "3" _
+                             , "4"
                             'タブコントロールの色設定
                             ColorBunri(ThisMethodName, "ControlText", "ControlText")
                             br = New SolidBrush(Color.FromArgb(ColorAlpha, ColorRed, ColorGreen, ColorBlue))
                             ColorBunri(ThisMethodName, "GreenYellow", "GreenYellow")
                             bg = New SolidBrush(Color.FromArgb(ColorAlpha, ColorRed, ColorGreen, ColorBlue))
-                        Case CStr(5) _
-                             , CStr(6) _
-                             , CStr(7) _
-                             , CStr(8)
+                        Case "5" _
+                             , "6" _
+                             , "7" _
+                             , "8"
                             'タブコントロールの色設定
                             ColorBunri(ThisMethodName, "ControlText", "ControlText")
                             br = New SolidBrush(Color.FromArgb(ColorAlpha, ColorRed, ColorGreen, ColorBlue))
@@ -341,8 +338,7 @@ Partial Public Class FormMain
         Dim ThisMethodName As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
 
         Select Case WindowState
-            Case FormWindowState.Normal _
-                 , FormWindowState.Normal
+            Case FormWindowState.Normal
                 'フォーム　揃え設定時
                 If FormMainFittingSetFlag = True Then
 
@@ -423,7 +419,7 @@ Partial Public Class FormMain
                 End If
 
                 'フォーム揃え
-                If CBool(My.Settings.Item("FormMainFitting") And FormMainFittingSetFlag = False) = True Then
+                If My.Settings.Item("FormMainFitting") And FormMainFittingSetFlag = False Then
 
                     Dim LeftWork As Integer
                     LeftWork = Left
@@ -474,7 +470,7 @@ Partial Public Class FormMain
         Dim WindowsNowTimeSerial As Long
         Dim WindowsSetTickTime As String
 
-        WindowsTickCount = CInt(Environment.TickCount And Integer.MaxValue)
+        WindowsTickCount = Environment.TickCount And Integer.MaxValue
 
         '起動時間をシリアル値に変換
         WindowsTickSerial = CLng(WindowsTickCount / 1000)

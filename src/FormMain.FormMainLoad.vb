@@ -84,7 +84,6 @@ Partial Public Class FormMain
                                     NotifyIcon1.Visible = False
                                     Application.Restart()
                                 End Try
-                                DateTimeArrayCount = DateTimeArrayCount
                             End If
                     End Select
                 End If
@@ -95,11 +94,8 @@ Partial Public Class FormMain
 
         Me.MaximizeBox = My.Settings.Item(Me.Name & "_MaximizeBox")
         If MaximizeBox = True Then
-            Dim scrBmp As Bitmap = New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
-            ' The bitmap serves only for its size, so the maximized form is limited to the primary
-            ' screen's bounds.
-            Me.MaximumSize = scrBmp.Size
-            scrBmp.Dispose()
+            ' The maximized form is limited to the primary screen's bounds.
+            Me.MaximumSize = Screen.PrimaryScreen.Bounds.Size
         End If
 
         '色分離

@@ -99,11 +99,11 @@ Partial Public Class FormMain
             ' One to three comma fields mean an optional alpha followed by a colour name for
             ' ColorTranslator.FromHtml. Four or more fields mean numeric alpha, red, green and
             ' blue.
-            If ColorSeters.Split(CChar(",")).Length < 4 Then
+            If ColorSeters.Split(","c).Length < 4 Then
                 ' Alphaの設定有
                 If InStr(ColorSeters, ",") = 0 Then
                     ' With no comma the colour is fully opaque.
-                    MojiAlpha = CStr(255)
+                    MojiAlpha = "255"
                     ColorAlpha = 255
                 Else
                     ' Left keeps the comma, and Val stops at it. For example, "128,red" gives
@@ -128,11 +128,11 @@ Partial Public Class FormMain
                     End
                 End Try
                 MojiRed = CStr(MyColor.R)
-                ColorRed = CInt(MyColor.R)
+                ColorRed = MyColor.R
                 MojiGreen = CStr(MyColor.G)
-                ColorGreen = CInt(MyColor.G)
+                ColorGreen = MyColor.G
                 MojiBlue = CStr(MyColor.B)
-                ColorBlue = CInt(MyColor.B)
+                ColorBlue = MyColor.B
             Else
                 '---------------------------------------------------------------------------
                 ColorSeters = ColorSeters & ", "
@@ -183,13 +183,13 @@ Partial Public Class FormMain
             ' The yellow setting button is the visible marker that a colour fell back to the
             ' 128,128,128,128 substitute.
             ButtonSetting.BackColor = Color.Yellow
-            MojiAlpha = CStr(128)
+            MojiAlpha = "128"
             ColorAlpha = 128
-            MojiRed = CStr(128)
+            MojiRed = "128"
             ColorRed = 128
-            MojiGreen = CStr(128)
+            MojiGreen = "128"
             ColorGreen = 128
-            MojiBlue = CStr(128)
+            MojiBlue = "128"
             ColorBlue = 128
         End If
 
@@ -282,7 +282,7 @@ Partial Public Class FormMain
                             '======================================================================================================================
                         ElseIf LCase(ProcessName) = "explorer" Then
                             Call ApplicationRun(MethodName & " 1/4", PathNameValue & "\" & FileNameValue, "")
-                            Call ButtonBackColor(MethodName & " 1/6", "On", CInt(Index), ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
+                            Call ButtonBackColor(MethodName & " 1/6", "On", Index, ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
 
                             ' Disabling then re-enabling restarts TimerExplorer's interval from
                             ' zero on every explorer launch.
@@ -291,7 +291,7 @@ Partial Public Class FormMain
                             TimerExplorerFlag = True
                         Else
                             Call ApplicationRun(MethodName & " 2/4", PathNameValue & "\" & FileNameValue, "")
-                            Call ButtonBackColor(MethodName & " 2/6", "On", CInt(Index), ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
+                            Call ButtonBackColor(MethodName & " 2/6", "On", Index, ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
                         End If
                         '======================================================================================================================
                     ElseIf LCase(ProcessName) = "explorer" Then
@@ -299,7 +299,7 @@ Partial Public Class FormMain
                         Call LogOut(MethodName, MethodName & "  Line 2066 , " & FuncCurrentLineNumberGet(2069) & vbCrLf)
                         '======================================================================================================================
                         Call ApplicationRun(MethodName & " 3/4", PathNameValue & "\" & FileNameValue, "")
-                        Call ButtonBackColor(MethodName & " 3/6", "On", CInt(Index), ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
+                        Call ButtonBackColor(MethodName & " 3/6", "On", Index, ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
                         TimerExplorer.Enabled = False
                         TimerExplorer.Enabled = True
                         TimerExplorerFlag = True
@@ -319,14 +319,14 @@ Partial Public Class FormMain
                         My.Settings.Item("ButtonFile" & Bank & Microsoft.VisualBasic.Right(Str(100 + CDbl(Bangou)), 2)) = "DateTimeRunOff" & RunBangou
                         ' An empty RunParameter makes ApplicationRun fall back to the button's own
                         ' ParameterArray entry.
-                        Call ApplicationRun(CStr(MethodName), RunPathName & "\" & RunFileName, RunParameter)
+                        Call ApplicationRun(MethodName, RunPathName & "\" & RunFileName, RunParameter)
                         '======================================================================================================================
                     Else
                         '======================================================================================================================
                         Call LogOut(MethodName, MethodName & "  Line 2103 , " & FuncCurrentLineNumberGet(2106) & "  Bank = " & Bank & "  Bangou = " & Bangou.ToString & vbCrLf)
                         '======================================================================================================================
                         Call ApplicationRun(MethodName & " 4/4", PathNameValue & "\" & FileNameValue, "")
-                        Call ButtonBackColor(MethodName & " 6/6", "On", CInt(Index), ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
+                        Call ButtonBackColor(MethodName & " 6/6", "On", Index, ColorOnAlpha, ColorOnRed, ColorOnGreen, ColorOnBlue)
                     End If
 
                     Cursor.Current = Cursors.Default
@@ -356,8 +356,8 @@ Partial Public Class FormMain
             RunParame = RunParameterValue
         End If
         ' 起動アプリケーション
-        Dim RPath As String = Microsoft.VisualBasic.Left(RunPathFileName, CInt(InStrRev(RunPathFileName, "\", -1)) - 1)
-        Dim RFile As String = Microsoft.VisualBasic.Right(RunPathFileName, Len(RunPathFileName) - CInt(InStrRev(RunPathFileName, "\", -1)))
+        Dim RPath As String = Microsoft.VisualBasic.Left(RunPathFileName, InStrRev(RunPathFileName, "\", -1) - 1)
+        Dim RFile As String = Microsoft.VisualBasic.Right(RunPathFileName, Len(RunPathFileName) - InStrRev(RunPathFileName, "\", -1))
         ' With no "." the whole file name becomes the extension. For example, "book.xlsx" gives
         ' "xlsx".
         Dim RExtention As String = Microsoft.VisualBasic.Right(RFile, Len(RFile) - InStrRev(RFile, ".", -1))

@@ -135,9 +135,8 @@ Partial Public Class FormMain
                     If pIdArray(BANGOU) = 0 Then
 
                         '書き込み中の場合、タイトルで対応
-                        For Each pForEach As Process In
+                        For Each objAllProcess In
                             Process.GetProcesses()
-                            objAllProcess = pForEach
 
                             ' Windows with no title cannot match by title or by id, so they are
                             ' skipped.
@@ -171,9 +170,8 @@ Partial Public Class FormMain
 
                     Else
                         ExistBool = False
-                        For Each pForEach As Process In
+                        For Each objAllProcess In
                             Process.GetProcesses()
-                            objAllProcess = pForEach
 
                             If objAllProcess.MainWindowTitle.Length = 0 Then
                                 Continue For

@@ -10,7 +10,6 @@ Module FunctionHHMMSStoSerial
 
         'ローカル宣言
         Dim FunctionName As String = MethodBase.GetCurrentMethod.Name
-        Dim Answer As Long = 0
         Dim HH As Long = 0
         Dim MM As Long = 0
         Dim SS As Long = 0

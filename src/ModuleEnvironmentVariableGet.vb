@@ -38,7 +38,7 @@ Module ModuleEnvironmentVariableGet
         Dim strEnvironmentName As String = ""
         Dim strEnvironmentValue As String = ""
         Dim DrctFlag As String = ""
-        Dim PathExtensionFlag As String = False
+        Dim PathExtensionFlag As Boolean = False
         ' Logging is forced on for this listing, and the caller's setting is restored at the end.
         Dim TmpLogOutFlag As Boolean = LogOutFlag
 
