@@ -463,12 +463,10 @@ Partial Public Class FormMain
 
         Dim WindowsTickCount As Integer
         Dim WindowsTickSerial As Long
-        Dim WindowsPowerOnTime As Long
         Dim WindowsPowerOnTimeSerial As Long
         Dim WindowsPowerOnTimeString As String
         Dim WindowsNowTimeString As String
         Dim WindowsNowTimeSerial As Long
-        Dim WindowsSetTickTime As String
 
         WindowsTickCount = Environment.TickCount And Integer.MaxValue
 

@@ -2,11 +2,9 @@ Option Explicit On
 Imports AsToyBox.ModuleInitialize
 Imports AsToyBox.ModuleLogOut
 Imports AsToyBox.ModuleLogErrorOut
-Imports AsToyBox.ModuleFolderString
 Imports AsToyBox.FunctionFolderResolution
 Imports AsToyBox.FunctionCurrentLineNumberGet
 Imports AsToyBox.FunctionEnvironmentVariableChange
-Imports AsToyBox.FunctionCurrentDateTimeGet
 Imports AsToyBox.ModuleSpecialDirectryAllGet
 Imports AsToyBox.ModuleEnvironmentVariableGet
 
