@@ -23,14 +23,14 @@ Module FunctionSpecialDirectryChange
     Public Function FuncSpecialDirectryChange(ByVal CallModule As String _
                                             , ByVal OriginalPathName As String _
                                             , ByVal ItemName As String) As String
-        Dim ThisMedhodName As String = MethodBase.GetCurrentMethod.Name         ' FunctionName
+        Dim ThisMethodName As String = MethodBase.GetCurrentMethod.Name         ' FunctionName
 
         Dim ReturnData As String = OriginalPathName
         Dim WorkDataIndex1 As Integer = 0
         Dim WorkDataIndex2 As Integer = 0
         Dim BeforeString As String = ""
-        Dim AfterDtring As String = ""
-        Dim RemoveString As String = ""
+        Dim AfterString As String = ""
+        Dim RemainingString As String = ""
 
         CallCount += 1
 
@@ -56,14 +56,14 @@ Module FunctionSpecialDirectryChange
             WorkDataIndex2 = ReturnData.IndexOf("#", WorkDataIndex1 + 1)
             If WorkDataIndex1 = 0 And WorkDataIndex2 = Len(ReturnData) - 1 Then
                 BeforeString = ReturnData
-                AfterDtring = FuncSpecialDirectryConvert(ThisMedhodName, BeforeString)
-                LogOut(ThisMedhodName, "'" & AfterDtring & "'")
-                ReturnData = AfterDtring
+                AfterString = FuncSpecialDirectryConvert(ThisMethodName, BeforeString)
+                LogOut(ThisMethodName, "'" & AfterString & "'")
+                ReturnData = AfterString
 
-                If BeforeString = AfterDtring Or AfterDtring = "" Then
+                If BeforeString = AfterString Or AfterString = "" Then
                     LogOutFlag = True
                     ErrorCount += 1
-                    DialogMessage = "        Function = " & ThisMedhodName & vbCrLf _
+                    DialogMessage = "        Function = " & ThisMethodName & vbCrLf _
                                   & "Source code line = 85" & vbCrLf _
                                   & "      CallModule = " & CallModule & vbCrLf _
                                   & "OriginalPathName = " & OriginalPathName & vbCrLf _
@@ -72,9 +72,9 @@ Module FunctionSpecialDirectryChange
                                   & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                   & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                   & "項目名  " & ItemName & vbCrLf _
-                                  & "設定値  " & FuncFolderResolution(ThisMedhodName, ReturnData, "", 2, 2) & vbCrLf
+                                  & "設定値  " & FuncFolderResolution(ThisMethodName, ReturnData, "", 2, 2) & vbCrLf
 
-                    LogErrorOut(ThisMedhodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
+                    LogErrorOut(ThisMethodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
 
                     DialogMessage += vbCrLf & "継続しますか？" & vbCrLf & vbCrLf & _
                                      "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
@@ -102,7 +102,7 @@ Module FunctionSpecialDirectryChange
                 If WorkDataIndex2 = -1 Then
                     LogOutFlag = True
                     ErrorCount += 1
-                    DialogMessage = "        Function = " & ThisMedhodName & vbCrLf _
+                    DialogMessage = "        Function = " & ThisMethodName & vbCrLf _
                                     & "Source code line = 137" & vbCrLf _
                                     & "      CallModule = " & CallModule & vbCrLf _
                                     & "OriginalPathName = " & OriginalPathName & vbCrLf _
@@ -111,10 +111,10 @@ Module FunctionSpecialDirectryChange
                                     & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                     & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                     & "項目名  " & ItemName & vbCrLf & vbCrLf _
-                                    & "" & FuncFolderResolution(ThisMedhodName, ReturnData, "", 2, 2) & vbCrLf & vbCrLf _
+                                    & "" & FuncFolderResolution(ThisMethodName, ReturnData, "", 2, 2) & vbCrLf & vbCrLf _
                                     & "対になる # が見つかりません。" & vbCrLf
 
-                    LogErrorOut(ThisMedhodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
+                    LogErrorOut(ThisMethodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
 
                     DialogMessage += vbCrLf & "継続しますか？" & vbCrLf & vbCrLf & _
                                      "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
@@ -136,13 +136,13 @@ Module FunctionSpecialDirectryChange
                 ' Mid is 1-based while IndexOf is 0-based, hence the +2. For "#Desktop#\a.txt",
                 ' Index1 = 0 and Index2 = 8, so Mid(ReturnData, 2, 7) gives "Desktop".
                 BeforeString = Mid(ReturnData, WorkDataIndex1 + 2, WorkDataIndex2 - WorkDataIndex1 - 1)
-                AfterDtring = FuncSpecialDirectryConvert(ThisMedhodName, BeforeString)
+                AfterString = FuncSpecialDirectryConvert(ThisMethodName, BeforeString)
 
-                If BeforeString = AfterDtring Or AfterDtring = "" Then ' BeforeString と AfterDtring が一致、;環境変数が空白の時は変換失敗としてスルー
+                If BeforeString = AfterString Or AfterString = "" Then ' BeforeString と AfterString が一致、;環境変数が空白の時は変換失敗としてスルー
                     LogOutFlag = True
                     ErrorCount += 1
 
-                    DialogMessage = "        Function = " & ThisMedhodName & vbCrLf _
+                    DialogMessage = "        Function = " & ThisMethodName & vbCrLf _
                                     & "Source code line = 185" & vbCrLf _
                                     & "      CallModule = " & CallModule & vbCrLf _
                                     & "OriginalPathName = " & OriginalPathName & vbCrLf _
@@ -151,9 +151,9 @@ Module FunctionSpecialDirectryChange
                                     & "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf _
                                     & "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf _
                                     & "項目名  " & ItemName & vbCrLf _
-                                    & FuncFolderResolution(ThisMedhodName, ReturnData, "", 2, 2) & vbCrLf & vbCrLf _
+                                    & FuncFolderResolution(ThisMethodName, ReturnData, "", 2, 2) & vbCrLf & vbCrLf _
                                     & BeforeString & " が未設定です。" & vbCrLf
-                    LogErrorOut(ThisMedhodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
+                    LogErrorOut(ThisMethodName, vbCrLf & "==========================================" & vbCrLf & DialogMessage & "==========================================" & vbCrLf)
 
                     DialogMessage += vbCrLf & "継続しますか？" & vbCrLf & vbCrLf & _
                                      "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
@@ -174,23 +174,23 @@ Module FunctionSpecialDirectryChange
 
                 If WorkDataIndex1 = 0 Then
                     If WorkDataIndex2 = Len(ReturnData) Then
-                        ReturnData = AfterDtring
+                        ReturnData = AfterString
                     Else
                         ' Keeps the text after the closing '#'. With "#Desktop#\a.txt" (length 15,
                         ' Index2 = 8) this is the last 6 characters, "\a.txt".
-                        RemoveString = Right(ReturnData, Len(ReturnData) - WorkDataIndex2 - 1)
-                        ReturnData = AfterDtring & RemoveString
+                        RemainingString = Right(ReturnData, Len(ReturnData) - WorkDataIndex2 - 1)
+                        ReturnData = AfterString & RemainingString
                     End If
 
                 Else
                     If WorkDataIndex2 = Len(ReturnData) Then
-                        ReturnData = Left(ReturnData, WorkDataIndex1) & AfterDtring & RemoveString
+                        ReturnData = Left(ReturnData, WorkDataIndex1) & AfterString & RemainingString
                     Else
                         ' Keeps the text before the opening '#'; with Index1 = 3 this is the first
                         ' 3 characters.
                         Dim LeftString As String = Left(ReturnData, WorkDataIndex1)
-                        RemoveString = Right(ReturnData, Len(ReturnData) - WorkDataIndex2 - 1)
-                        ReturnData = LeftString & AfterDtring & RemoveString
+                        RemainingString = Right(ReturnData, Len(ReturnData) - WorkDataIndex2 - 1)
+                        ReturnData = LeftString & AfterString & RemainingString
                     End If
                 End If
             End If

@@ -10,7 +10,7 @@ Module FunctionSpecialDirectryConvert
     '
     Public Function FuncSpecialDirectryConvert(ByVal CallModule As String _
                                              , ByVal ConvertData As String)            ' FunctionName
-        Dim ThisMedhodName As String = MethodBase.GetCurrentMethod.Name  ' FunctionName
+        Dim ThisMethodName As String = MethodBase.GetCurrentMethod.Name  ' FunctionName
 
         Dim ReturnString As String = ""
         ' Both the input and every Case label pass through LCase, so "desktop", "Desktop" and

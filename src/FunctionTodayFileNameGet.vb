@@ -15,7 +15,7 @@ Module FunctionTodayFileNameGet
     Public Function FuncTodayFileNameGet(ByVal CallModule As String _
                                        , ByVal PathFileName As String _
                                        , ByVal ButtonNumber As String)
-        Dim ThisMedhodName As String = MethodBase.GetCurrentMethod.Name                      ' FunctionName
+        Dim ThisMethodName As String = MethodBase.GetCurrentMethod.Name                      ' FunctionName
 
         Dim MatchFileName As String = ""
         Dim PathNameDir As String         ' PathFileName から抽出したディレクトリ
@@ -51,17 +51,17 @@ Module FunctionTodayFileNameGet
         ' the extension ".txt", the folder is listed with "app_*.txt".
         SearchPattern = Left(FileNameTemp, InStr(FileNameTemp, "*"))
 
-        LogOut(ThisMedhodName, "***************************************************************************" & _
+        LogOut(ThisMethodName, "***************************************************************************" & _
                                               "***********************")
-        LogOut(ThisMedhodName, "****** " & ThisMedhodName & " Start")
-        LogOut(ThisMedhodName, "    ButtonNumber = " & ButtonNumber)
-        LogOut(ThisMedhodName, "    PathFileName = " & FuncFolderResolution(ThisMedhodName, PathFileName, "", 52, 2))
-        LogOut(ThisMedhodName, "")
-        LogOut(ThisMedhodName, "     PathNameDir = " & FuncFolderResolution(ThisMedhodName, PathNameDir, "", 52, 2))
-        LogOut(ThisMedhodName, "    FileNameTemp = " & FileNameTemp)
-        LogOut(ThisMedhodName, "ExtentionNameDir = " & ExtentionNameDir)
-        LogOut(ThisMedhodName, "   SearchPattern = " & SearchPattern)
-        LogOut(ThisMedhodName, "")
+        LogOut(ThisMethodName, "****** " & ThisMethodName & " Start")
+        LogOut(ThisMethodName, "    ButtonNumber = " & ButtonNumber)
+        LogOut(ThisMethodName, "    PathFileName = " & FuncFolderResolution(ThisMethodName, PathFileName, "", 52, 2))
+        LogOut(ThisMethodName, "")
+        LogOut(ThisMethodName, "     PathNameDir = " & FuncFolderResolution(ThisMethodName, PathNameDir, "", 52, 2))
+        LogOut(ThisMethodName, "    FileNameTemp = " & FileNameTemp)
+        LogOut(ThisMethodName, "ExtentionNameDir = " & ExtentionNameDir)
+        LogOut(ThisMethodName, "   SearchPattern = " & SearchPattern)
+        LogOut(ThisMethodName, "")
 
         ' Only the root, such as "C:\" (or "/" off Windows), is checked. A missing folder on an
         ' existing drive is left to the Try.
@@ -77,10 +77,10 @@ Module FunctionTodayFileNameGet
                     DayOffset = Val(Mid(FileNameTemp, InStrRev(FileNameTemp, "-"), 2))
                     FileDate = DateTime.Today
                     MatchDate = Format(FileDate.AddDays(DayOffset), "yyyy_MM_dd")
-                    LogOut(ThisMedhodName, "       MatchDate = " & MatchDate)
+                    LogOut(ThisMethodName, "       MatchDate = " & MatchDate)
 
                     For Each File As FileInfo In QueryFiles
-                        LogOut(ThisMedhodName, File.FullName)
+                        LogOut(ThisMethodName, File.FullName)
                         ' FullName includes the folder, so a date in the folder path also matches.
                         ' When several files match, the last one enumerated wins.
                         If InStr(File.FullName, MatchDate) Then
@@ -90,40 +90,40 @@ Module FunctionTodayFileNameGet
                 Catch exception As Exception
                     ' Exceptions are only logged here, not shown. If no match was found, the
                     ' dialog below still reports it.
-                    DialogMessage = vbCrLf & "     FunctionName = " & ThisMedhodName & vbCrLf & _
+                    DialogMessage = vbCrLf & "     FunctionName = " & ThisMethodName & vbCrLf & _
                                               "       LineNumber = 112" & vbCrLf & _
                                               "     ButtonNumber = " & ButtonNumber & vbCrLf & _
                                               "     FileNameTemp = " & FileNameTemp & vbCrLf & _
                                               "    SearchPattern = " & SearchPattern & vbCrLf & _
                                               " ExtentionNameDir = " & ExtentionNameDir & vbCrLf & exception.Message
-                    LogErrorOut(ThisMedhodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
+                    LogErrorOut(ThisMethodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
                                                           DialogMessage & vbCrLf & _
                                                           "------------------------------------------------------------------------------" & vbCrLf)
                 End Try
             Catch exception As Exception
-                DialogMessage = vbCrLf & "     FunctionName = " & ThisMedhodName & vbCrLf & _
+                DialogMessage = vbCrLf & "     FunctionName = " & ThisMethodName & vbCrLf & _
                                           "       LineNumber = 128" & vbCrLf & _
                                           "     ButtonNumber = " & ButtonNumber & vbCrLf & _
                                           "     FileNameTemp = " & FileNameTemp & vbCrLf & _
                                           "    SearchPattern = " & SearchPattern & vbCrLf & _
                                           " ExtentionNameDir = " & ExtentionNameDir & vbCrLf & exception.Message
-                LogErrorOut(ThisMedhodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
+                LogErrorOut(ThisMethodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
                                                       DialogMessage & vbCrLf & _
                                                       "------------------------------------------------------------------------------" & vbCrLf)
             End Try
         End If
-        LogOut(ThisMedhodName, "")
+        LogOut(ThisMethodName, "")
         ' Only this first miss shows a dialog, because the flag set here makes later calls return
         ' "" early.
         If MatchFileName = "" Then
-            DialogMessage = "     FunctionName = " & ThisMedhodName & vbCrLf & _
+            DialogMessage = "     FunctionName = " & ThisMethodName & vbCrLf & _
                               "       LineNumber = 147" & vbCrLf & _
                               "     ButtonNumber = " & ButtonNumber & vbCrLf & _
                               "     FileNameTemp = " & FileNameTemp & vbCrLf & _
                               "    SearchPattern = " & SearchPattern & vbCrLf & _
                               " ExtentionNameDir = " & ExtentionNameDir & vbCrLf & vbCrLf & _
                               "*yyyy_MM_dd* の引数に該当するファイルが有りません。"
-            LogErrorOut(ThisMedhodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
+            LogErrorOut(ThisMethodName, vbCrLf & "------------------------------------------------------------------------------" & vbCrLf & _
                                                   DialogMessage & vbCrLf & _
                                                   "------------------------------------------------------------------------------" & vbCrLf)
 
@@ -132,12 +132,12 @@ Module FunctionTodayFileNameGet
                                   , DialogTitle)
             FuncTodayFileNameGetErrorFlag = True
         Else
-            LogOut(ThisMedhodName, "    MatchFileName = " & FuncFolderResolution(ThisMedhodName, MatchFileName, "", 52, 2))
+            LogOut(ThisMethodName, "    MatchFileName = " & FuncFolderResolution(ThisMethodName, MatchFileName, "", 52, 2))
         End If
 
-        LogOut(ThisMedhodName, "****** " & ThisMedhodName & " End")
+        LogOut(ThisMethodName, "****** " & ThisMethodName & " End")
 
-        LogOut(ThisMedhodName, "***************************************************************************" & _
+        LogOut(ThisMethodName, "***************************************************************************" & _
                                               "***********************" & vbCrLf)
 
         Return MatchFileName
